@@ -348,6 +348,7 @@ Partial Public Class Form1
                     TargetRow("TargetStatus") = "Host not Found"
                     grdDeployProgress.Update()
                     grdDeployProgress.Refresh()
+                    progOverall.Value = intCount
                     Continue For
                 End If
 

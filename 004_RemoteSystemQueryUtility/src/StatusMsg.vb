@@ -2,10 +2,10 @@ Option Explicit On
 Option Strict On
 
 ''' <summary>
-''' A copy still refers to the same grid row.
+''' A copy still refers to the same data row.
 ''' </summary>
 Public Structure StatusMsg
-    Public row As Infragistics.Win.UltraWinGrid.UltraGridRow
-    Public Action As String
+    Public row As System.Data.DataRow
+    Public Action As Integer
     Public Status As String
 End Structure

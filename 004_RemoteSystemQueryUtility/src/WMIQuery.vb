@@ -106,7 +106,7 @@ Public Class WMIQuery
     ''' Returns False both when no process matches and when the query fails. Only HasErrors and
     ''' GetLastError tell the two apart.
     ''' </summary>
-    Private Function ProcessExist(ByVal procName As String) As Boolean
+    Friend Function ProcessExist(ByVal procName As String) As Boolean
         Try
             ' Create WMI query
             Dim searcher As New ManagementObjectSearcher(scope, New _

@@ -25,7 +25,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private arThreads As New ArrayList
     Dim AlreadyStartedOnce As Boolean = False
-    Dim RestartingQuery As Boolean = True
+    Public RestartingQuery As Boolean = True
     Dim LastRow As Integer = 0
     Dim ThisItem As String = ""
     Dim IsLoaded As Boolean = False

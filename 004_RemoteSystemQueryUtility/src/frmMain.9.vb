@@ -591,6 +591,7 @@ Partial Public Class frmMain
         Timer1.Stop()
         Dim Current As QueryThread
         Dim tsTimeSpan As TimeSpan
+        Dim t1, t2 As DateTime
         Dim iMaxThreadTime As Integer = CInt(IIf(txtTimeout.Text = "", 1, txtTimeout.Text)) * 60000
         'Check to make sure that none of them have run longer than the timeout
         Dim arThreadsToBeRemoved As New ArrayList

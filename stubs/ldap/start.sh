@@ -1,0 +1,38 @@
+#!/bin/sh
+# Starts the stand-in for the example domain's controller: Debian's slapd on 127.0.0.1:$DS_LDAP_PORT
+# (3899 unless set), with a fresh database seeded from seed.ldif. Does nothing when it is already
+# running. Prints the settings the programs need as export lines on stdout, so either
+#   stubs/ldap/start.sh >/dev/null && . stubs/ldap/env.sh     or     eval "$(stubs/ldap/start.sh)"
+set -e
+HERE=$(cd "$(dirname "$0")" && pwd)
+. "$HERE/env.sh"
+RUN=$DS_LDAP_RUN
+PATH=$PATH:/usr/sbin
+
+running() {
+	[ -f "$RUN/slapd.pid" ] && kill -0 "$(cat "$RUN/slapd.pid")" 2>/dev/null
+}
+
+if running; then
+	echo "slapd already running (pid $(cat "$RUN/slapd.pid"), ldap://$DS_SERVER/)" >&2
+else
+	rm -rf "$RUN"
+	mkdir -p "$RUN/db"
+	sed -e "s#@HERE@#$HERE#g" -e "s#@RUN@#$RUN#g" "$HERE/slapd.conf" > "$RUN/slapd.conf"
+	slapadd -q -f "$RUN/slapd.conf" -l "$HERE/seed.ldif"
+	if ! slapd -f "$RUN/slapd.conf" -h "ldap://$DS_SERVER/"; then
+		echo "slapd did not start on ldap://$DS_SERVER/ (is the port in use? set DS_LDAP_PORT)" >&2
+		exit 1
+	fi
+	i=0
+	until ldapsearch -x -LLL -H "ldap://$DS_SERVER/" -b "" -s base namingContexts >/dev/null 2>&1; do
+		i=$((i + 1))
+		if [ $i -ge 50 ]; then
+			echo "slapd did not answer on ldap://$DS_SERVER/" >&2
+			exit 1
+		fi
+		sleep 0.2
+	done
+	echo "slapd started (pid $(cat "$RUN/slapd.pid"), ldap://$DS_SERVER/, run dir $RUN)" >&2
+fi
+echo "export DS_DOMAIN=$DS_DOMAIN DS_NETBIOS=$DS_NETBIOS DS_BASE_DN=$DS_BASE_DN DS_SERVER=$DS_SERVER"

@@ -1,0 +1,100 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>Drives forms as a user would: modal dialogs answered on a timer, clicks, waits.</summary>
+Public Module UI
+
+    Public Function Shown(Of T As Form)(ByVal f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Runs act on the first open form that match accepts, once it shows (a modal dialog).</summary>
+    Public Sub OnForm(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso match(x))
+                                If f IsNot Nothing Then
+                                    tm.Stop()
+                                    act(f)
+                                End If
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        OnForm(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
+    End Sub
+
+    Public Sub OnMessageBox(ByVal answer As DialogResult)
+        OnForm(Function(f) f.GetType.Name = "MessageBoxForm", Sub(f) f.DialogResult = answer)
+    End Sub
+
+    ''' <summary>Answers the next file dialog with this file name.</summary>
+    Public Sub OnFileDialog(ByVal fileName As String)
+        OnForm(Function(f) f.GetType.FullName.Contains("CommonDialog"),
+               Sub(f)
+                   Dim box As ComboBox = f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                   box.Text = fileName
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub)
+    End Sub
+
+    Public Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim sw As Stopwatch = Stopwatch.StartNew
+        Do While sw.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim sw As Stopwatch = Stopwatch.StartNew
+        Do Until condition() OrElse sw.Elapsed.TotalSeconds > seconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Xunit.Assert.True(condition(), "timed out waiting")
+    End Sub
+
+    ''' <summary>Presses a masked edit's spin button (the upper one when up).</summary>
+    Public Sub Spin(ByVal edit As Control, ByVal up As Boolean)
+        Dim spinner As Control = edit.Controls.Cast(Of Control).First(Function(c) c.Dock = DockStyle.Right)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(spinner, {New MouseEventArgs(MouseButtons.Left, 1, 1, If(up, 1, spinner.Height - 1), 0)})
+    End Sub
+
+    ''' <summary>All cell texts of an .xls file, tab-separated.</summary>
+    Public Function XlsText(ByVal file As String) As String
+        Using s As New FileStream(file, FileMode.Open, FileAccess.Read)
+            Dim book As New NPOI.HSSF.UserModel.HSSFWorkbook(s)
+            Dim sheet As NPOI.SS.UserModel.ISheet = book.GetSheetAt(0)
+            Dim text As New Text.StringBuilder
+            For i As Integer = sheet.FirstRowNum To sheet.LastRowNum
+                If sheet.GetRow(i) Is Nothing Then Continue For
+                For Each c As NPOI.SS.UserModel.ICell In sheet.GetRow(i).Cells
+                    text.Append(c.ToString).Append(vbTab)
+                Next
+                text.AppendLine()
+            Next
+            Return text.ToString
+        End Using
+    End Function
+
+    ''' <summary>Points Mono's event log at a fresh folder (MONO_EVENTLOG_TYPE=local) and returns it.</summary>
+    Public Function EventLogFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath, "eventlog-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.SetEnvironmentVariable("MONO_EVENTLOG_TYPE", "local:" & dir)
+        Return dir
+    End Function
+
+    Public Function AllText(ByVal dir As String) As String
+        Return String.Join(vbLf, Directory.GetFiles(dir, "*", SearchOption.AllDirectories).Select(Function(f) File.ReadAllText(f)))
+    End Function
+
+End Module
