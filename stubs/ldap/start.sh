@@ -18,6 +18,12 @@ if running; then
 else
 	rm -rf "$RUN"
 	mkdir -p "$RUN/db"
+	# Debian's msuser.schema has no matching rules, so slapd could not evaluate the programs'
+	# filters on its attributes: the copy gets them (Directory String: caseIgnore, Integer and large
+	# integer: integerMatch, Boolean: booleanMatch; objectCategory keeps none and so comes back as stored).
+	sed -e "/^#/!s/\(SYNTAX '1.3.6.1.4.1.1466.115.121.1.15'\)/EQUALITY caseIgnoreMatch SUBSTR caseIgnoreSubstringsMatch \1/" \
+		-e "/^#/!s/\(SYNTAX '\(1.3.6.1.4.1.1466.115.121.1.27\|MSADlargeInteger\)'\)/EQUALITY integerMatch ORDERING integerOrderingMatch \1/" \
+		-e "/^#/!s/\(SYNTAX '1.3.6.1.4.1.1466.115.121.1.7'\)/EQUALITY booleanMatch \1/" /etc/ldap/schema/msuser.schema > "$RUN/msuser.schema"
 	sed -e "s#@HERE@#$HERE#g" -e "s#@RUN@#$RUN#g" "$HERE/slapd.conf" > "$RUN/slapd.conf"
 	slapadd -q -f "$RUN/slapd.conf" -l "$HERE/seed.ldif"
 	if ! slapd -f "$RUN/slapd.conf" -h "ldap://$DS_SERVER/"; then

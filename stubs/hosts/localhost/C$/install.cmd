@@ -1,0 +1,2 @@
+echo "installed on $(pwd) args: $*" >> Logs/pkg-install.txt
+sleep ${SLEEP:-2}
