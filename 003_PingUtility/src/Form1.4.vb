@@ -314,10 +314,10 @@ Partial Public Class Form1
 
             If IsStopped Then Exit For
 
-            TargetName = CStr(TargetRow("TargetName"))
             bolResolved = False
 
             Try
+                TargetName = CStr(TargetRow("TargetName"))
 
                 If bolResolved Then Continue For
 

@@ -118,6 +118,7 @@ Public Class Form1Tests
         Dim xls As String = Path.Combine(Path.GetTempPath, "ping-export-" & Guid.NewGuid.ToString("N") & ".xls")
         Using f As Form1 = UI.Shown(New Form1)
             AddTargets(f, "localhost", "nosuchhost.invalid")
+            f.dsPing.Tables("Targets").Rows.Add(f.dsPing.Tables("Targets").NewRow)
             ToLastTab(f)
             f.btnNext.PerformClick()
             UI.WaitFor(Function() f.btnNext.Text = "Finished")
@@ -127,8 +128,9 @@ Public Class Form1Tests
             Assert.Equal("127.0.0.1", CStr(rows(0)("TargetIP")))
             Assert.Equal("Host not Found", CStr(rows(1)("TargetStatus")))
             Assert.Equal("Complete", CStr(rows(1)("TargetAction")))
+            Assert.Equal("Complete", CStr(rows(2)("TargetAction")))
             Assert.Equal("Complete", f.lblDeploymentProgress.Text)
-            Assert.Equal(2, f.progOverall.Value)
+            Assert.Equal(3, f.progOverall.Value)
 
             UI.OnFileDialog(xls)
             UI.Click(f.UltraLabel45)
