@@ -283,6 +283,7 @@ Public Class frmADExplorer
             If Not ADP.ADPath Is Nothing AndAlso ADP.Enumerated = False Then
                 GetChildEntries(ADP.ADPath, e.TreeNode)
                 ADP.Enumerated = True
+                e.TreeNode.Tag = ADP
                 e.TreeNode.Expanded = True
             End If
         Catch ex As System.Exception
@@ -353,6 +354,7 @@ Public Class frmADExplorer
                 Dim ADP As ADProps = CType(CurrentNode.Tag, ADProps)
                 GetChildEntries(ADP.ADPath, CurrentNode)
                 ADP.Enumerated = True
+                CurrentNode.Tag = ADP
                 CurrentNode.Expanded = True
             Case "Only Computers"
                 ExportObjects(CurrentNode, ADObjectCategory.Computer)
@@ -387,7 +389,7 @@ Public Class frmADExplorer
                     Dim rootNode As Infragistics.Win.UltraWinTree.UltraTreeNode = Me.treeAD.GetNodeByKey("Root")
                     rootNode.Text = "Root (" & newPath.Replace("DC=", "").Replace(",", ".").Replace("LDAP://", "") & ")"
                     Dim nodeInfo As New ADProps
-                    nodeInfo.ADPath = "LDAP://" & newPath
+                    nodeInfo.ADPath = newPath
                     nodeInfo.Enumerated = True
                     rootNode.Tag = nodeInfo
 
@@ -447,9 +449,8 @@ Public Class frmADExplorer
         End If
         Dim objCount As Integer = 0
         objCount = TempList.FindAll.Count
-        ' "#,###" shows 12345 as "12,345". Because every digit is optional, a count of 0 shows as
-        ' an empty string.
-        Dim Total As String = String.Format("{0:#,###}", objCount)
+        ' "#,##0" shows 12345 as "12,345" and a count of 0 as "0".
+        Dim Total As String = String.Format("{0:#,##0}", objCount)
         MsgBox(myitemname & ": " & Total)
         Cursor.Current = Cursors.Default
         Application.DoEvents()
@@ -472,10 +473,14 @@ Public Class frmADExplorer
             Else
                 If type = ADObjectCategory.Person Then
                     TempList.Filter = "(&(objectClass=user)(!objectClass=computer))"
+                ElseIf type = ADObjectCategory.Computer Then
+                    TempList.Filter = "(&(objectClass=computer)(!operatingSystem=*Server*))"
                 ElseIf type = ADObjectCategory.Server Then
                     TempList.Filter = "(&(objectClass=computer)(operatingSystem=*Server*))"
                 ElseIf type = ADObjectCategory.DomainController Then
                     TempList.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalSystemObject=TRUE))"
+                ElseIf type = ADObjectCategory.GlobalGroup Then
+                    TempList.Filter = "(&(objectClass=group)(groupType:1.2.840.113556.1.4.803:=2))"
                 ElseIf type = ADObjectCategory.Other Then
                     TempList.Filter = String.Empty
                 Else

@@ -119,7 +119,7 @@ Partial Public Class frmMain
             For Each adEntry As DirectoryEntry In entry.Children
                 ' A _LimitChildrenTo of -1 means no cap on the number of children.
                 If Environment.TickCount < tickDebug + intBreakMS AndAlso _
-                    (_LimitChildrenTo = -1 Or intChildCount <= _LimitChildrenTo) Then
+                    (_LimitChildrenTo = -1 Or intChildCount < _LimitChildrenTo) Then
 
                     ' skip computers
                     If _LimitResultsTo = ADObjectCategory.Person Then
@@ -362,7 +362,7 @@ Partial Public Class frmMain
                 CurrentNode.Nodes.Clear()
                 Dim myData As ADProps = CType(CurrentNode.Tag, ADProps)
 
-                GetChildEntries(myData.ADPath, CurrentNode)
+                GetChildEntries(myData.ADPath & "", CurrentNode)
                 myData.Enumerated = True
                 CurrentNode.Tag = myData
                 CurrentNode.Expanded = True
@@ -487,8 +487,8 @@ Partial Public Class frmMain
 
         intCount = mySearcher.FindAll.Count
 
-        ' The "#,###" format gives "12,345" for 12345 but an empty string for 0.
-        Dim strCount As String = String.Format("{0:#,###}", intCount)
+        ' The "#,##0" format gives "12,345" for 12345 and "0" for 0.
+        Dim strCount As String = String.Format("{0:#,##0}", intCount)
         MsgBox(str & ": " & strCount)
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -517,6 +517,8 @@ Partial Public Class frmMain
                     mySearcher.Filter = "(&(objectClass=computer)(operatingSystem=*Server*))"
                 ElseIf type = ADObjectCategory.DomainController Then
                     mySearcher.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalSystemObject=TRUE))"
+                ElseIf type = ADObjectCategory.GlobalGroup Then
+                    mySearcher.Filter = "(&(objectClass=group)(groupType:1.2.840.113556.1.4.803:=2))"
                 ElseIf type = ADObjectCategory.Other Then
                     mySearcher.Filter = String.Empty
                 Else

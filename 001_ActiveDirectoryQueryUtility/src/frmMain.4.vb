@@ -166,6 +166,9 @@ Partial Public Class frmMain
                 search.Filter = "(&(objectClass=PrintQueue)(printerName=" & filter & "))"
             Case ADObjectCategory.Other
                 search.PropertiesToLoad.Clear()
+                filter = txtAllItems.Text.Replace("%", "*")
+                If filter = "" Then filter = "*"
+                search.Filter = "(name=" & filter & ")"
             Case ADObjectCategory.ServerDisabled
                 Dim advCategory As ADObjectCategory = ddAdvFind.Value
                 Select Case advCategory
@@ -179,17 +182,17 @@ Partial Public Class frmMain
                     Case ADObjectCategory.Server
                         search.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)"
                     Case ADObjectCategory.DomainController
-                        search.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalObject=TRUE)"
+                        search.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalSystemObject=TRUE)"
                     Case Else
                         search.Filter = "(&(objectClass=" & advCategory.ToString & ")"
                 End Select
                 AdvSearchProp = txtWhereProperty.Text.Trim
                 If ddValue.Value = 0 Then
-                    search.Filter = search.Filter & "(" & AdvSearchProp & ModValueToString(txtValue.Text, ddModifier.Value) & ")"
+                    search.Filter = search.Filter & "(" & IIf(ddModifier.Value = ModifierType.NotEqual AndAlso txtValue.Text <> "", "!", Nothing) & AdvSearchProp & ModValueToString(txtValue.Text, ddModifier.Value) & ")"
                 Else
                     search.Filter = search.Filter & "(|"
                     For Each row As DataRow In dsValues.Tables("Values").Rows
-                        search.Filter = search.Filter & "(" & AdvSearchProp & ModValueToString(row("Value"), ddModifier.Value) & ")"
+                        search.Filter = search.Filter & "(" & IIf(ddModifier.Value = ModifierType.NotEqual AndAlso row("Value") <> "", "!", Nothing) & AdvSearchProp & ModValueToString(row("Value"), ddModifier.Value) & ")"
                     Next
                     search.Filter = search.Filter & ")"
                 End If
@@ -234,7 +237,7 @@ Partial Public Class frmMain
             Case ModifierType.EndsWith
                 Return "=*" & value
             Case ModifierType.NotEqual
-                Return "!=" & value
+                Return "=" & value
             Case ModifierType.StartsWith
                 Return "=" & value & "*"
         End Select

@@ -81,7 +81,6 @@ Public Class CopyFileEx
 
             If overwrite AndAlso fidest.Exists Then
                 fidest.Delete()
-                Return CopyFileResults.DestWasOverwritten
             ElseIf Not overwrite AndAlso fidest.Exists Then
                 Try
                     ' A destination of the same size counts as already copied. If either
@@ -108,8 +107,8 @@ Public Class CopyFileEx
                 Array.Clear(mReadBuffer, 0, UBound(mReadBuffer))
                 Array.Clear(mWriteBuffer, 0, UBound(mWriteBuffer))
                 mFinished.Reset()
-                ' The write gate starts open so the first WriteCallBack can pass it. Each
-                ' callback reopens it when its write has ended.
+                ' The write gate starts open so the first ReadCallBack can pass it. Each
+                ' WriteCallBack reopens it when its write has ended.
                 mWriteWait.Set()
 
                 mFileSize = fiSoruce.Length
@@ -188,6 +187,7 @@ Public Class CopyFileEx
                 Dim sender As New ProgressEventArgs(mFileSize, mReadSoFar, gRowID)
                 onProgress(sender)
                 '-- Copy the buffer so that we can start writing it
+                mWriteWait.WaitOne()
                 mReadBuffer.CopyTo(mWriteBuffer, 0)
                 mWriteStream.BeginWrite(mWriteBuffer, 0, numRead, AddressOf WriteCallBack, mWriteStream)
                 '-- Finally start another read operation
@@ -201,7 +201,6 @@ Public Class CopyFileEx
     End Sub
 
     Protected Overridable Sub WriteCallBack(ByVal ar As IAsyncResult)
-        mWriteWait.WaitOne()
         Try
             CType(ar.AsyncState, IO.FileStream).EndWrite(ar)
         Catch ex As Exception

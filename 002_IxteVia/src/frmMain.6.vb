@@ -588,7 +588,7 @@ Partial Public Class frmMain
             Dim fsize As System.IO.FileInfo = New System.IO.FileInfo(txtInstallFileLocation.Text)
 
             Dim theFileSize As String = ConvertBytes(fsize.Length)
-            lblInstallPackage.Text = System.IO.Path.GetFileName(ofdInstallFile.FileName) & " (" & theFileSize & ")"
+            lblInstallPackage.Text = System.IO.Path.GetFileName(txtInstallFileLocation.Text) & " (" & theFileSize & ")"
 
         Catch ex As Exception
             ' A missing or unreadable file makes FileInfo.Length throw, so the label shows the raw

@@ -20,8 +20,8 @@ Partial Public Class frmMain
 
         StartLogFile()
 
-        ' The loop begins at LastRow, the index of the last row handed to a worker by an earlier
-        ' call.
+        ' The loop begins at LastRow, the index of the first row an earlier call did not hand to a
+        ' worker.
         Dim lr As Integer = Me.LastRow
 
         For i As Integer = lr To dsRemoteInstall.Tables("Targets").Rows.Count - 1
@@ -110,7 +110,7 @@ Partial Public Class frmMain
             ' already sees this worker.
             SetInstances(1)
 
-            Me.LastRow = i
+            Me.LastRow = i + 1
 
             bg.WorkerReportsProgress = True
             bg.WorkerSupportsCancellation = True
@@ -132,7 +132,7 @@ Partial Public Class frmMain
     Public Function CanSpawnAnotherInstance() As Boolean
 
         Dim timeout As Integer
-
+        Dim st, ct As DateTime
 
         Dim arIndexesToRemove As New ArrayList
 
@@ -325,29 +325,31 @@ Partial Public Class frmMain
     ''' </summary>
     Public Function WriteLine(ByVal TextToWrite As String)
 
-        Try
+        SyncLock Me
+            Try
 
-            Dim sw1 As System.IO.StreamWriter
+                Dim sw1 As System.IO.StreamWriter
 
-            If File.Exists(Me.LogFile) Then
+                If File.Exists(Me.LogFile) Then
 
-                sw1 = File.AppendText(Me.LogFile)
+                    sw1 = File.AppendText(Me.LogFile)
 
-            Else
-
-
-                sw1 = File.CreateText(Me.LogFile)
+                Else
 
 
-            End If
+                    sw1 = File.CreateText(Me.LogFile)
 
 
-            sw1.WriteLine(TextToWrite)
-            sw1.Close()
+                End If
 
-        Catch ex As Exception
 
-        End Try
+                sw1.WriteLine(TextToWrite)
+                sw1.Close()
+
+            Catch ex As Exception
+
+            End Try
+        End SyncLock
     End Function
 
     Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopDeployment.Click
@@ -424,8 +426,9 @@ Partial Public Class frmMain
 
     Private Sub tmrWait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrWait.Tick
 
-        ' Stopped first so the deployment starts only once.
+        ' Stopped first so the deployment starts only once; the countdown ends with it.
         tmrWait.Stop()
+        Me.Timer1.Stop()
 
         Me.btnNext.Text = "Finished"
 
@@ -489,8 +492,9 @@ Partial Public Class frmMain
 
     Private Sub btnStartNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartNow.Click
 
-        ' Stops the countdown so it does not keep updating after the deployment starts.
+        ' Stops the countdown and the scheduled start, so neither runs after the deployment starts.
         Me.Timer1.Stop()
+        Me.tmrWait.Stop()
 
         Me.lblCountDown.Text = "00:00:00"
 
@@ -513,6 +517,8 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
+        Me.Timer1.Stop()
+        Me.tmrWait.Stop()
         Me.lblCountDown.Text = "00:00:00"
 
         Me.pnlReviewInformation.Visible = True
@@ -661,10 +667,13 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Runs on the UI thread when the worker ends and frees its slot.
+    ''' Runs on the UI thread when the worker ends and frees its slot, unless the timeout sweep in
+    ''' CanSpawnAnotherInstance already removed the instance and freed the slot there.
     ''' </summary>
     Private Sub bgw1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
-        SetInstances(-1)
+        For Each ins As RemoteInstallInstance In Me.arInstances
+            If ins.bg Is sender Then SetInstances(-1)
+        Next
         sender.dispose()
     End Sub
 

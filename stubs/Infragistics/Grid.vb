@@ -2,8 +2,7 @@
 ' Namespace Infragistics.Win.UltraWinGrid: a grid bound to a DataSet table (DataSource + DataMember),
 ' shown through a DataGridView. The designer band decides which columns show (Hidden, Header.Caption,
 ' Header.VisiblePosition); Rows and Cells read and write the table's DataRows directly.
-' Table changes made on other threads are not passed to the DataGridView there: they are posted to
-' the grid's thread, which then repaints or re-reads the rows.
+' Table changes, from any thread, reach the DataGridView on the grid's own thread.
 
 Imports System.Data
 Imports System.Globalization
@@ -76,7 +75,9 @@ Namespace Infragistics.Win.UltraWinGrid
     ''' The grid. Binding happens at EndInit, on DataSource/DataMember changes, at DataBind(), and
     ''' otherwise as soon as the table can be found (handle creation, Rows, Refresh). Each binding raises
     ''' InitializeLayout once, then InitializeRow for every row; InitializeRow is raised again for each
-    ''' row that is added or changed.
+    ''' row that is added or changed. The DataGridView inside is not data-bound: its rows are filled
+    ''' from the table's rows that pass the column filters, each carrying its DataRow in Tag, and are
+    ''' brought up to date on the grid's thread after every change of the table, from whatever thread.
     ''' </summary>
     Public Class UltraGrid
         Inherits Control
@@ -89,32 +90,31 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private ReadOnly _uiThread As Thread = Thread.CurrentThread
         Private ReadOnly _view As InnerGrid
-        Private ReadOnly _source As ThreadAwareSource
         Private _dataSource As Object
         Private _dataMember As String = ""
         Private _initializing As Boolean
         Private _table As DataTable
         Private _knownColumns As Integer
+        Private _syncing As Boolean
         Private ReadOnly _rows As New Dictionary(Of DataRow, UltraGridRow)()
 
-        ' Work posted from other threads, done on the grid's thread by Flush.
+        ' Work posted by table events (from any thread), done on the grid's thread by Flush.
         Private ReadOnly _pendingLock As New Object()
-        Private _pendingReset As Boolean
-        Private _pendingPaint As Boolean
         Private _posted As Boolean
         Private ReadOnly _pendingRows As New List(Of DataRow)()
 
         Public Sub New()
             DisplayLayout = New UltraGridLayout(Me)
             Selected = New UltraGridSelected(Me)
-            _source = New ThreadAwareSource(Me)
             _view = New InnerGrid(Me)
             _view.Dock = DockStyle.Fill
-            _view.AutoGenerateColumns = False
             _view.AllowUserToAddRows = False
             _view.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             AddHandler _view.CellBeginEdit, AddressOf OnViewCellBeginEdit
+            AddHandler _view.CellValueChanged, AddressOf OnViewCellValueChanged
+            AddHandler _view.UserDeletingRow, AddressOf OnViewUserDeletingRow
             AddHandler _view.CellFormatting, AddressOf OnViewCellFormatting
+            AddHandler _view.Leave, AddressOf OnViewLeave
             Controls.Add(_view)
         End Sub
 
@@ -164,9 +164,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Overrides Sub Refresh()
             If OnUiThread() Then
                 Bind(False)
+                Flush()
                 MyBase.Refresh()
             Else
-                Schedule(False, Nothing)
+                Schedule(Nothing)
             End If
         End Sub
 
@@ -175,7 +176,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 _view.Update()
                 MyBase.Update()
             Else
-                Schedule(False, Nothing)
+                Schedule(Nothing)
             End If
         End Sub
 
@@ -183,9 +184,12 @@ Namespace Infragistics.Win.UltraWinGrid
             _initializing = True
         End Sub
 
+        ''' <summary>Binds; a designer DataSet whose EndInit comes later (its tables are added then) is bound to when it is initialized.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             Bind(False)
+            Dim ds As ISupportInitializeNotification = TryCast(_dataSource, ISupportInitializeNotification)
+            If _table Is Nothing AndAlso ds IsNot Nothing AndAlso Not ds.IsInitialized Then AddHandler ds.Initialized, Sub(s, e) Bind(False)
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
@@ -226,7 +230,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End SyncLock
             DisplayLayout.Bands.Clear()
             If t Is Nothing Then
-                _view.DataSource = Nothing
+                _view.Rows.Clear()
                 _view.Columns.Clear()
                 Return
             End If
@@ -239,11 +243,10 @@ Namespace Infragistics.Win.UltraWinGrid
             band.SyncColumns(t)
             DisplayLayout.Bands.Add(band)
             RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
-            Dim view As New DataView(t)
-            view.RowFilter = band.FilterExpression()
-            _source.DataSource = view
             RebuildView()
             AddHandler t.RowChanged, AddressOf OnTableRowChanged
+            AddHandler t.RowDeleted, AddressOf OnTableRowChanged
+            AddHandler t.TableCleared, AddressOf OnTableCleared
             AddHandler t.Columns.CollectionChanged, AddressOf OnTableColumnsChanged
             For Each r As DataRow In t.Rows
                 RaiseInitializeRow(r)
@@ -253,41 +256,83 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub Unhook()
             If _table Is Nothing Then Return
             RemoveHandler _table.RowChanged, AddressOf OnTableRowChanged
+            RemoveHandler _table.RowDeleted, AddressOf OnTableRowChanged
+            RemoveHandler _table.TableCleared, AddressOf OnTableCleared
             RemoveHandler _table.Columns.CollectionChanged, AddressOf OnTableColumnsChanged
         End Sub
 
-        ''' <summary>Makes the DataGridView's columns from the band (new table columns join the band) and rebinds it.</summary>
+        ''' <summary>Makes the DataGridView's columns from the band (new table columns join the band), then its rows.</summary>
         Private Sub RebuildView()
-            _view.DataSource = Nothing
-            _view.Columns.Clear()
-            If _table Is Nothing Then Return
-            Dim band As UltraGridBand = DisplayLayout.Bands(0)
-            band.SyncColumns(_table)
-            Dim o As UltraGridOverride = DisplayLayout.Override
-            _view.AllowUserToAddRows = o.AllowAddNew <> AllowAddNew.No
-            _view.AllowUserToDeleteRows = o.AllowDelete <> DefaultableBoolean.False
-            _view.MultiSelect = o.SelectTypeRow = SelectType.Extended
-            If o.CellClickAction = CellClickAction.RowSelect Then
-                _view.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-                _view.EditMode = DataGridViewEditMode.EditProgrammatically
-            End If
-            For Each c As UltraGridColumn In band.Columns.OrderBy(Function(x) x.Header.VisiblePosition)
-                If Not _table.Columns.Contains(c.Key) Then Continue For
-                Dim gc As DataGridViewColumn
-                If _table.Columns(c.Key).DataType Is GetType(Boolean) Then
-                    gc = New DataGridViewCheckBoxColumn()
-                Else
-                    gc = New DataGridViewTextBoxColumn()
+            _syncing = True
+            Try
+                _view.Rows.Clear()
+                _view.Columns.Clear()
+                Dim band As UltraGridBand = DisplayLayout.Bands(0)
+                band.SyncColumns(_table)
+                Dim o As UltraGridOverride = DisplayLayout.Override
+                _view.AllowUserToAddRows = o.AllowAddNew <> AllowAddNew.No
+                _view.AllowUserToDeleteRows = o.AllowDelete <> DefaultableBoolean.False
+                _view.MultiSelect = o.SelectTypeRow = SelectType.Extended
+                If o.CellClickAction = CellClickAction.RowSelect Then
+                    _view.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+                    _view.EditMode = DataGridViewEditMode.EditProgrammatically
                 End If
-                gc.Name = c.Key
-                gc.DataPropertyName = c.Key
-                gc.HeaderText = If(String.IsNullOrEmpty(c.Header.Caption), c.Key, c.Header.Caption)
-                gc.Visible = Not c.Hidden
-                If c.Width > 0 Then gc.FillWeight = c.Width
-                _view.Columns.Add(gc)
+                For Each c As UltraGridColumn In band.Columns.OrderBy(Function(x) x.Header.VisiblePosition)
+                    If Not _table.Columns.Contains(c.Key) Then Continue For
+                    Dim gc As DataGridViewColumn
+                    If _table.Columns(c.Key).DataType Is GetType(Boolean) Then
+                        gc = New DataGridViewCheckBoxColumn()
+                    Else
+                        gc = New DataGridViewTextBoxColumn()
+                    End If
+                    gc.Name = c.Key
+                    gc.HeaderText = If(String.IsNullOrEmpty(c.Header.Caption), c.Key, c.Header.Caption)
+                    gc.Visible = Not c.Hidden
+                    gc.SortMode = DataGridViewColumnSortMode.NotSortable
+                    If c.Width > 0 Then gc.FillWeight = c.Width
+                    _view.Columns.Add(gc)
+                Next
+                _knownColumns = _table.Columns.Count
+            Finally
+                _syncing = False
+            End Try
+            SyncRows()
+        End Sub
+
+        ''' <summary>Brings the DataGridView's rows in line with the table: the rows that pass the filters, in table order, with current values.</summary>
+        Private Sub SyncRows()
+            Dim band As UltraGridBand = DisplayLayout.Bands(0)
+            Dim want As New List(Of DataRow)()
+            For Each r As DataRow In _table.Rows
+                If r.RowState <> DataRowState.Deleted AndAlso r.RowState <> DataRowState.Detached AndAlso band.Passes(r) Then want.Add(r)
             Next
-            _knownColumns = _table.Columns.Count
-            _view.DataSource = _source
+            _syncing = True
+            Try
+                ' Keep the shown rows that are still wanted, in order; drop the others; add the rest.
+                Dim n As Integer = 0
+                For Each vr As DataGridViewRow In _view.Rows.Cast(Of DataGridViewRow)().ToList()
+                    If vr.Tag Is Nothing Then Continue For
+                    If n < want.Count AndAlso vr.Tag Is want(n) Then
+                        n += 1
+                    ElseIf Not vr.IsNewRow Then
+                        _view.Rows.Remove(vr)
+                    End If
+                Next
+                For i As Integer = n To want.Count - 1
+                    _view.Rows(_view.Rows.Add()).Tag = want(i)
+                Next
+                For Each vr As DataGridViewRow In _view.Rows
+                    Dim r As DataRow = TryCast(vr.Tag, DataRow)
+                    If r Is Nothing OrElse r.RowState = DataRowState.Deleted OrElse r.RowState = DataRowState.Detached Then Continue For
+                    For Each gc As DataGridViewColumn In _view.Columns
+                        Dim v As Object = r(gc.Name)
+                        If TypeOf v Is DBNull Then v = Nothing
+                        If Not Object.Equals(vr.Cells(gc.Index).Value, v) Then vr.Cells(gc.Index).Value = v
+                    Next
+                Next
+            Finally
+                _syncing = False
+            End Try
         End Sub
 
         Friend Function GetRow(row As DataRow) As UltraGridRow
@@ -322,43 +367,40 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Function SelectedRowList() As List(Of UltraGridRow)
             Dim list As New List(Of UltraGridRow)()
             For Each vr As DataGridViewRow In _view.SelectedRows
-                Dim r As DataRow = BoundRow(vr.Index)
+                Dim r As DataRow = TableRow(vr.Index)
                 If r IsNot Nothing Then list.Add(GetRow(r))
             Next
             Return list
         End Function
 
-        ''' <summary>The table row behind a DataGridView row; Nothing for the add-row and rows not yet added.</summary>
-        Private Function BoundRow(index As Integer) As DataRow
-            If index < 0 OrElse index >= _view.Rows.Count OrElse _view.Rows(index).IsNewRow Then Return Nothing
-            Dim drv As DataRowView = TryCast(_view.Rows(index).DataBoundItem, DataRowView)
-            If drv Is Nothing OrElse drv.Row.RowState = DataRowState.Detached OrElse drv.Row.RowState = DataRowState.Deleted Then Return Nothing
-            Return drv.Row
+        ''' <summary>The table row shown in a DataGridView row; Nothing for the add-row before anything is typed in it.</summary>
+        Private Function TableRow(index As Integer) As DataRow
+            If index < 0 OrElse index >= _view.Rows.Count Then Return Nothing
+            Dim r As DataRow = TryCast(_view.Rows(index).Tag, DataRow)
+            If r Is Nothing OrElse r.RowState = DataRowState.Detached OrElse r.RowState = DataRowState.Deleted Then Return Nothing
+            Return r
         End Function
 
         Private Sub RaiseInitializeRow(row As DataRow)
             If row.Table IsNot _table OrElse row.RowState = DataRowState.Detached OrElse row.RowState = DataRowState.Deleted Then Return
             RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(GetRow(row)))
-            _view.Invalidate()
         End Sub
 
         Private Sub OnTableRowChanged(sender As Object, e As DataRowChangeEventArgs)
-            If OnUiThread() Then
-                RaiseInitializeRow(e.Row)
-            Else
-                Schedule(False, e.Row)
-            End If
+            Schedule(e.Row)
+        End Sub
+
+        Private Sub OnTableCleared(sender As Object, e As DataTableClearEventArgs)
+            Schedule(Nothing)
         End Sub
 
         Private Sub OnTableColumnsChanged(sender As Object, e As CollectionChangeEventArgs)
-            Schedule(True, Nothing)
+            Schedule(Nothing)
         End Sub
 
-        ''' <summary>Called from any thread: queues a repaint (and a re-read of rows and columns when reset is True) on the grid's thread.</summary>
-        Friend Sub Schedule(reset As Boolean, row As DataRow)
+        ''' <summary>Called from any thread: queues Flush on the grid's thread (once until it runs), remembering the changed row.</summary>
+        Private Sub Schedule(row As DataRow)
             SyncLock _pendingLock
-                If reset Then _pendingReset = True
-                _pendingPaint = True
                 If row IsNot Nothing AndAlso Not _pendingRows.Contains(row) Then _pendingRows.Add(row)
                 If _posted OrElse Not IsHandleCreated Then Return
                 _posted = True
@@ -373,40 +415,68 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Private Sub Flush()
-            Dim reset, paint As Boolean
             Dim changed As DataRow()
             SyncLock _pendingLock
-                reset = _pendingReset
-                paint = _pendingPaint
                 changed = _pendingRows.ToArray()
-                _pendingReset = False
-                _pendingPaint = False
                 _pendingRows.Clear()
                 _posted = False
             End SyncLock
             If _table Is Nothing Then Return
-            If reset Then
-                If _table.Columns.Count <> _knownColumns Then RebuildView() Else _source.ResetBindings(False)
-            End If
+            If _table.Columns.Count <> _knownColumns Then RebuildView() Else SyncRows()
             For Each r As DataRow In changed
                 RaiseInitializeRow(r)
             Next
-            If paint Then _view.Invalidate()
+            _view.Invalidate()
         End Sub
 
-        ''' <summary>Raises BeforeCellActivate for a click on a data cell; False when the handler cancels it.</summary>
+        ''' <summary>
+        ''' A cell edited in the grid writes its DataRow; typing into the add-row adds a DataRow to the
+        ''' table. Mono's DataGridView raises CellValueChanged before it stores an edited value, so the
+        ''' value is taken from the editing control while there is one.
+        ''' </summary>
+        Private Sub OnViewCellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+            If _syncing OrElse _table Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim vr As DataGridViewRow = _view.Rows(e.RowIndex)
+            Dim key As String = _view.Columns(e.ColumnIndex).Name
+            Dim v As Object = vr.Cells(e.ColumnIndex).Value
+            If _view.EditingControl IsNot Nothing AndAlso _view.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex) Then v = _view.EditingControl.Text
+            Try
+                Dim r As DataRow = TryCast(vr.Tag, DataRow)
+                If r Is Nothing Then
+                    r = _table.NewRow()
+                    r(key) = If(v, DBNull.Value)
+                    _table.Rows.Add(r)
+                    vr.Tag = r
+                ElseIf r.RowState <> DataRowState.Deleted AndAlso r.RowState <> DataRowState.Detached Then
+                    r(key) = If(v, DBNull.Value)
+                End If
+            Catch ex As Exception
+                Schedule(Nothing)
+            End Try
+        End Sub
+
+        Private Sub OnViewUserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs)
+            Dim r As DataRow = TableRow(e.Row.Index)
+            If r IsNot Nothing Then r.Table.Rows.Remove(r)
+        End Sub
+
+        ''' <summary>Leaving the grid ends a cell edit, so what was typed reaches the table.</summary>
+        Private Sub OnViewLeave(sender As Object, e As EventArgs)
+            If _view.IsCurrentCellInEditMode Then _view.EndEdit()
+        End Sub
+
+        ''' <summary>Raises BeforeCellActivate for a click on a cell of a table row; False when the handler cancels it.</summary>
         Private Function ActivateCell(rowIndex As Integer, columnIndex As Integer) As Boolean
-            Dim r As DataRow = BoundRow(rowIndex)
+            Dim r As DataRow = TableRow(rowIndex)
             If r Is Nothing OrElse columnIndex < 0 Then Return True
-            Dim e As New CancelableCellEventArgs(GetRow(r).Cells(_view.Columns(columnIndex).DataPropertyName))
+            Dim e As New CancelableCellEventArgs(GetRow(r).Cells(_view.Columns(columnIndex).Name))
             RaiseEvent BeforeCellActivate(Me, e)
-            _view.Invalidate()
             Return Not e.Cancel
         End Function
 
-        ''' <summary>Editing the add-row is what inserts a row: BeforeRowInsert may cancel it.</summary>
+        ''' <summary>Starting to type into the add-row is what inserts a row: a BeforeRowInsert handler may cancel it.</summary>
         Private Sub OnViewCellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
-            If e.RowIndex < 0 OrElse Not _view.Rows(e.RowIndex).IsNewRow Then Return
+            If e.RowIndex < 0 OrElse _view.Rows(e.RowIndex).Tag IsNot Nothing Then Return
             Dim a As New BeforeRowInsertEventArgs()
             RaiseEvent BeforeRowInsert(Me, a)
             e.Cancel = a.Cancel
@@ -414,7 +484,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>Shows a row's Appearance.BackColor (set by InitializeRow and BeforeCellActivate handlers).</summary>
         Private Sub OnViewCellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
-            Dim r As DataRow = BoundRow(e.RowIndex)
+            Dim r As DataRow = TableRow(e.RowIndex)
             If r Is Nothing Then Return
             Dim gr As UltraGridRow = Nothing
             SyncLock _rows
@@ -423,26 +493,10 @@ Namespace Infragistics.Win.UltraWinGrid
             If Not gr.Appearance.BackColor.IsEmpty Then e.CellStyle.BackColor = gr.Appearance.BackColor
         End Sub
 
-        ''' <summary>The BindingSource between the DataView and the DataGridView: list changes raised on other threads are posted instead of passed on.</summary>
-        Private Class ThreadAwareSource
-            Inherits BindingSource
-
-            Private ReadOnly _owner As UltraGrid
-
-            Public Sub New(owner As UltraGrid)
-                _owner = owner
-            End Sub
-
-            Protected Overrides Sub OnListChanged(e As ListChangedEventArgs)
-                If _owner Is Nothing OrElse _owner.OnUiThread() Then
-                    MyBase.OnListChanged(e)
-                Else
-                    _owner.Schedule(e.ListChangedType <> ListChangedType.ItemChanged, Nothing)
-                End If
-            End Sub
-        End Class
-
-        ''' <summary>The DataGridView inside: a mouse press on a cell raises BeforeCellActivate first; cancelled, the press does nothing.</summary>
+        ''' <summary>
+        ''' The DataGridView inside: a mouse press on a cell raises BeforeCellActivate first; cancelled, the
+        ''' press does nothing.
+        ''' </summary>
         Private Class InnerGrid
             Inherits DataGridView
 
@@ -547,22 +601,6 @@ Namespace Infragistics.Win.UltraWinGrid
                 End If
             Next
         End Sub
-
-        ''' <summary>The column filters as a DataView.RowFilter expression (values compared as text).</summary>
-        Friend Function FilterExpression() As String
-            Dim parts As New List(Of String)()
-            For Each f As ColumnFilter In ColumnFilters.Filters
-                Dim col As String = "[" & f.Key.Replace("\", "\\").Replace("]", "\]") & "]"
-                For Each v As Object In f.FilterConditions.Values
-                    If v Is Nothing OrElse TypeOf v Is DBNull Then
-                        parts.Add(col & " IS NULL")
-                    Else
-                        parts.Add("Convert(" & col & ", 'System.String') = '" & AsText(v).Replace("'", "''") & "'")
-                    End If
-                Next
-            Next
-            Return String.Join(" AND ", parts)
-        End Function
 
         ''' <summary>True when the row meets every filter condition.</summary>
         Friend Function Passes(row As DataRow) As Boolean

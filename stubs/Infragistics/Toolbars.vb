@@ -324,7 +324,7 @@ Namespace Infragistics.Win.UltraWinToolbars
                 If t.InstanceProps.IsFirstInGroup AndAlso items.Count > 0 Then items.Add(New ToolStripSeparator())
                 Dim mi As New ToolStripMenuItem(t.SharedProps.Caption)
                 Dim tool As ToolBase = t
-                Dim sub_ As PopupMenuTool = TryCast(t, PopupMenuTool)
+                Dim sub_ As PopupMenuTool = TryCast(t.UnderlyingTool, PopupMenuTool)
                 If sub_ IsNot Nothing Then
                     mi.DropDownItems.Add(New ToolStripMenuItem("")) ' makes it a sub-menu until it opens
                     AddHandler mi.DropDownOpening, Sub(s, ev) Prepare(sub_, mi.DropDownItems)

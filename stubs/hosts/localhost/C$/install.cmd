@@ -1,2 +1,0 @@
-echo "installed on $(pwd) args: $*" >> Logs/pkg-install.txt
-sleep ${SLEEP:-2}
