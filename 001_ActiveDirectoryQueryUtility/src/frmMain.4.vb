@@ -183,6 +183,8 @@ Partial Public Class frmMain
                         search.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)"
                     Case ADObjectCategory.DomainController
                         search.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalSystemObject=TRUE)"
+                    Case ADObjectCategory.Other
+                        search.Filter = "(&"
                     Case Else
                         search.Filter = "(&(objectClass=" & advCategory.ToString & ")"
                 End Select

@@ -172,6 +172,7 @@ Partial Public Class Form1
 
         Catch exp As Exception
             ' Rows added before an error stay in the table.
+            btnImport.Enabled = True
             MsgBox("An error occurred: " & exp.Message)
         End Try
     End Sub

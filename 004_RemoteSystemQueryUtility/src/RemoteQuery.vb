@@ -653,8 +653,8 @@ Public Class RemoteQuery
         Dim max As Integer
         Dim str As String
 
-        ' Nothing and empty strings both give "<NO DATA>". Non-null values that are not UInt64,
-        ' String or Array fall through and return Nothing.
+        ' Nothing and empty strings both give "<NO DATA>". Other values (Boolean, integers) give
+        ' their text.
         If Not someObj Is Nothing Then
             'Format filesize
             If TypeOf someObj Is UInt64 Then
@@ -686,6 +686,8 @@ Public Class RemoteQuery
                     End If
                 Next
                 Return str
+            Else
+                Return CStr(someObj)
             End If
         Else
             Return "<NO DATA>"

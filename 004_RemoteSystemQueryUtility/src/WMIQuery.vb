@@ -278,7 +278,6 @@ Public Class WMIQuery
                     ' The 32-bit value is returned as decimal text, for example 1 as "1".
                     strReturnValue = CType(objOutParams.Item("uValue"), String)
                     clsRegistry.Dispose()
-                    scpRegistryScope.Path = Nothing
                     scpRegistryScope.Options.Username = Nothing
                     Return strReturnValue
 
@@ -302,7 +301,6 @@ Public Class WMIQuery
                     objOutParams = clsRegistry.InvokeMethod("GetExpandedStringValue", objInParams, Nothing)
                     strReturnValue = CType(objOutParams.Item("sValue"), String)
                     clsRegistry.Dispose()
-                    scpRegistryScope.Path = Nothing
                     scpRegistryScope.Options.Username = Nothing
                     Return strReturnValue
 
@@ -332,7 +330,6 @@ Public Class WMIQuery
                         Next i
                     End If
                     clsRegistry.Dispose()
-                    scpRegistryScope.Path = Nothing
                     scpRegistryScope.Options.Username = Nothing
                     Return strA.Trim
 
@@ -368,7 +365,6 @@ Public Class WMIQuery
                         strA = CType(objOutParams.Item("sValue"), String)
                     End If
                     clsRegistry.Dispose()
-                    scpRegistryScope.Path = Nothing
                     scpRegistryScope.Options.Username = Nothing
                     Return strA.Trim
 

@@ -316,7 +316,7 @@ Public Class frmADExplorer
                     Dim rootNode As Infragistics.Win.UltraWinTree.UltraTreeNode = Me.treeAD.GetNodeByKey("Root")
                     rootNode.Text = "Root (" & tmpPath.Replace("DC=", "").Replace(",", ".").Replace("LDAP://", "") & ")"
                     Dim nodeProps As New ADProps
-                    nodeProps.ADPath = "LDAP://" & tmpPath
+                    nodeProps.ADPath = tmpPath
                     nodeProps.Enumerated = True
                     rootNode.Tag = nodeProps
                 End If
@@ -372,8 +372,8 @@ Public Class frmADExplorer
         Dim cnt As Integer = 0
         cnt = mysearcher.FindAll.Count
 
-        ' A count of 0 formats as an empty string, and 12345 gives "12,345".
-        Dim result As String = String.Format("{0:#,###}", cnt)
+        ' 12345 gives "12,345".
+        Dim result As String = String.Format("{0:#,##0}", cnt)
 
         MsgBox(mymessage & ": " & result)
         Cursor.Current = Cursors.Default

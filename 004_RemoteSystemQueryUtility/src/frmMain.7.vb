@@ -626,7 +626,7 @@ Partial Public Class frmMain
 					"ItemName", _
 					"Time Zone", _
 					"ItemPropertyName", _
-					"TimeZone", _
+					"CurrentTimeZone", _
 					"Win32Object", _
 					"3"}, New Object() { _
 					"QueryInfo", _
@@ -1022,7 +1022,7 @@ Partial Public Class frmMain
 					"ItemName", _
 					"WINS Secondary Server", _
 					"ItemPropertyName", _
-					"WINSSecondarServer", _
+					"WINSSecondaryServer", _
 					"Win32Object", _
 					"10"}, New Object() { _
 					"QueryInfo", _

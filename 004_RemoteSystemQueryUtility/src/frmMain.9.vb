@@ -607,7 +607,7 @@ Partial Public Class frmMain
                 t2 = Now()
                 tsTimeSpan = t2.Subtract(t1)
 
-                If tsTimeSpan.Milliseconds >= iMaxThreadTime Then
+                If tsTimeSpan.TotalMilliseconds >= iMaxThreadTime Then
                     'If the difference in time is greater than the time alloted...kill it
                     'end thread and make as a complete thread
                     Try
@@ -620,8 +620,8 @@ Partial Public Class frmMain
 
                     End Try
                     Try
-                        Current.dr("Status") = "An error occurred: The query thread did not complete within a " & iMaxThreadTime & " minute time frame and was terminated."
-                        Current.row("TargetStatus") = "An error occurred: The query thread did not complete within a " & iMaxThreadTime & " minute time frame and was terminated."
+                        Current.dr("Status") = "An error occurred: The query thread did not complete within a " & iMaxThreadTime / 60000 & " minute time frame and was terminated."
+                        Current.row("TargetStatus") = "An error occurred: The query thread did not complete within a " & iMaxThreadTime / 60000 & " minute time frame and was terminated."
 
                     Catch ex As Exception
 

@@ -97,4 +97,28 @@ Public Module UI
         Return String.Join(vbLf, Directory.GetFiles(dir, "*", SearchOption.AllDirectories).Select(Function(f) File.ReadAllText(f)))
     End Function
 
+    ''' <summary>
+    ''' Starts a program twice the way users do (run.sh) and returns the window tree once the second
+    ''' copy has had time to start: the first shows its splash, the second only a message box.
+    ''' </summary>
+    Public Function WindowsOfTwoCopies(ByVal part As String) As String
+        Dim root As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(root, "run.sh"))
+            root = Path.GetDirectoryName(root.TrimEnd("/"c))
+        Loop
+        Dim copies As New List(Of Process)
+        Try
+            For i As Integer = 1 To 2
+                copies.Add(Process.Start(New ProcessStartInfo("bash", "run.sh " & part) With {.WorkingDirectory = root, .UseShellExecute = False}))
+                Threading.Thread.Sleep(5000)
+            Next
+            Dim tree As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return tree.StandardOutput.ReadToEnd
+        Finally
+            For Each p As Process In copies
+                If Not p.HasExited Then p.Kill()
+            Next
+        End Try
+    End Function
+
 End Module
