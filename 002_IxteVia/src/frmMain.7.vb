@@ -26,7 +26,7 @@ Partial Public Class frmMain
 
         For i As Integer = lr To dsRemoteInstall.Tables("Targets").Rows.Count - 1
 
-            If i > 10 Then
+            If i >= 10 Then
                 MsgBox("This trial version is limited to 10 systems")
                 Exit For
             End If
@@ -359,7 +359,9 @@ Partial Public Class frmMain
         End If
 
         ' Only stops further launches in StartDeployment. Running workers are not cancelled here.
+        ' A paused loop is released too, or it would wait in its pause loop for a hidden Resume.
         Me.IsStopped = True
+        Me.IsPaused = False
 
         Me.pnlReviewInformation.Visible = True
         Me.pnlDeployProgress.Visible = False
