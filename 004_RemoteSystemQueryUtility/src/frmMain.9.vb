@@ -263,7 +263,7 @@ Partial Public Class frmMain
                 Thread.Sleep(100)
                 Application.DoEvents()
             End While
-            While IsPaused
+            While IsPaused And Not IsStopped
                 'We do this so we can be processing the queue while we wait for new instance to start
                 Application.DoEvents()
                 ' While paused, no new target is started. Workers that are already running are not
