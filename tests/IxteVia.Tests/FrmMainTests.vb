@@ -199,12 +199,56 @@ Public Class FrmMainTests
         Dim list As String = Path.Combine(Work, "targets.txt")
         File.WriteAllText(list, "localhost" & vbLf & vbLf & "127.0.0.2" & vbLf)
         Using f As frmMain = Opened("typed")
+            Do While Tab(f) < 2 ' Target Systems
+                f.btnNext.PerformClick()
+            Loop
+            UI.OnDialog(Of dlgImport)(Sub(d)
+                                         d.radImportType.CheckedIndex = 0
+                                         d.ofd1.FileName = list
+                                         d.FileToImport = list
+                                         d.UltraOptionSet1.CheckedIndex = 0
+                                         d.btnOK.PerformClick()
+                                     End Sub)
+            f.btnImport.PerformClick()
+            Assert.Equal({"typed", "localhost", "127.0.0.2"}, f.dsRemoteInstall.Tables("Targets").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TargetName"))).ToArray)
         End Using
     End Sub
 
     ''' <summary>A control of one of 004's dialogs (Friend there).</summary>
     Private Shared Function Friendly(Of T)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.GetType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), T)
+    End Function
+
+    <Fact>
+    Public Sub I4_D1_TargetsImportedFromTheDirectoryAreTheComputersUnderTheChosenOU()
+        Using f As frmMain = Opened()
+            Do While Tab(f) < 2 ' Target Systems
+                f.btnNext.PerformClick()
+            Loop
+            Dim ran As Boolean = False
+            UI.OnDialog(Of dlgImport)(Sub(d)
+                                          Friendly(Of Infragistics.Win.UltraWinEditors.UltraOptionSet)(d, "radImportType").CheckedIndex = 1
+                                          ' Once loaded: its load pumps messages while it fills the tree.
+                                          UI.OnForm(Function(x) TypeOf x Is frmADExplorer AndAlso CBool(GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(x)),
+                                                    Sub(x)
+                                                        ran = True
+                                                        Dim tree As Infragistics.Win.UltraWinTree.UltraTree = Friendly(Of Infragistics.Win.UltraWinTree.UltraTree)(x, "treeAD")
+                                                        UI.WaitFor(Function() AllNodes(tree.Nodes).Any(Function(n) n.Text = "Sales"), 10)
+                                                        tree.ActiveNode = AllNodes(tree.Nodes).First(Function(n) n.Text = "Sales")
+                                                        Friendly(Of Button)(x, "btnOK").PerformClick()
+                                                    End Sub)
+                                          Friendly(Of Button)(d, "btnBrowse").PerformClick()
+                                          Friendly(Of Button)(d, "btnOK").PerformClick()
+                                      End Sub)
+            f.btnImport.PerformClick()
+            Assert.True(ran, "the explorer did not open")
+            Assert.Equal({"EAST-WS1", "SALES-WS1"}, f.dsRemoteInstall.Tables("Targets").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TargetName"))).OrderBy(Function(n) n).ToArray)
+            Assert.Equal("2 Imported", f.progImport.Text)
+        End Using
+    End Sub
+
+    Private Shared Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of Infragistics.Win.UltraWinTree.UltraTreeNode)
+        Return nodes.Cast(Of Infragistics.Win.UltraWinTree.UltraTreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
 
     <Fact>
