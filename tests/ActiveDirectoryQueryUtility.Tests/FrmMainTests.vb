@@ -106,9 +106,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub A1_ASecondCopyGetsTheTrialMessageInsteadOfStarting()
-        Dim windows As String = UI.WindowsOfTwoCopies("001")
-        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(windows, "The application will start in").Count)
-        Assert.Contains("""OK""", windows)
+        UI.AssertSecondCopyRefused("001")
     End Sub
 
     <Fact>

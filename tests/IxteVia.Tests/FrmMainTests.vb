@@ -136,9 +136,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub I1_ASecondCopyGetsTheTrialMessageInsteadOfStarting()
-        Dim windows As String = UI.WindowsOfTwoCopies("002")
-        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(windows, "The application will start in").Count)
-        Assert.Contains("""OK""", windows)
+        UI.AssertSecondCopyRefused("002")
     End Sub
 
     <Fact>

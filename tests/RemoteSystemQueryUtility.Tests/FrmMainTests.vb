@@ -149,9 +149,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub R1_ASecondCopyGetsTheTrialMessageInsteadOfStarting()
-        Dim windows As String = UI.WindowsOfTwoCopies("004")
-        Assert.Equal(1, Text.RegularExpressions.Regex.Matches(windows, "The application will start in").Count)
-        Assert.Contains("""OK""", windows)
+        UI.AssertSecondCopyRefused("004")
     End Sub
 
     <Fact>
@@ -441,6 +439,58 @@ Public Class FrmMainTests
             Assert.False(IO.File.Exists(file))
             Assert.False(left, "still listed")
         End Using
+    End Sub
+
+    ''' <summary>The WQL conditions RemoteQuery has WMIQuery build: a * or % turns = into LIKE (with * as %),
+    ''' on the service name, display name and path and the printer port; no wildcard stays an exact match.</summary>
+    <Fact>
+    Public Sub Rules_ServiceAndPrinterConditionsMatchAsBuilt()
+        Dim wmi As New WMIQuery("localhost")
+        Dim svc As Func(Of String, WMIQuery.ServiceQueryType, Object) = Function(n, t) wmi.GetWMIService(n, t)?.LateBoundObject("Name")
+        Assert.Equal("W32Time", svc("w32*", WMIQuery.ServiceQueryType.Name))
+        Assert.Equal("Spooler", svc("%Spool%", WMIQuery.ServiceQueryType.Name))
+        Assert.Null(svc("Spool", WMIQuery.ServiceQueryType.Name))
+        Assert.Equal("W32Time", svc("Windows Time", WMIQuery.ServiceQueryType.DisplayName))
+        Assert.Equal("ExampleAgent", svc("*\Inventory Agent\agent.exe*", WMIQuery.ServiceQueryType.PathName))
+        Dim prn As Func(Of String, Object) = Function(n) wmi.GetWMIPrinter(WMIQuery.PrinterQueryType.PortName, n)?.LateBoundObject("Name")
+        Assert.Equal("HP LaserJet 4250 PCL 6", prn("IP_*"))
+        Assert.Equal("Microsoft Office Document Image Writer", prn("Microsoft Document Imaging Writer Port:"))
+        Assert.Null(prn("LPT1:"))
+        Assert.Null(wmi.GetWMIPrinter(WMIQuery.PrinterQueryType.PrinterName, "Canon*"))
+    End Sub
+
+    ''' <summary>A name that pings but has no WMI host (no host file) fails at the connect step, with the
+    ''' current account: the target's status and the log carry "The RPC server is unavailable".</summary>
+    <Fact>
+    Public Sub Rules_AHostThatPingsButHasNoWmiIsUnableToConnect()
+        Dim log As String = Path.GetTempFileName
+        File.Delete(log)
+        Using f As frmMain = Opened("127.0.0.9")
+            f.LogFile = log
+            f.chkComputer.Checked = True
+            UI.Click(f.UltraLabel62)
+            Query(f)
+            WaitAllDone(f, 15)
+            Const msg As String = "Unable to connect: The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)"
+            Assert.Equal(msg, Target(f, 0)("TargetStatus"))
+            Assert.Equal(msg, Result(f, "127.0.0.9")("Status"))
+            Assert.Contains("127.0.0.9,Connecting to WMI," & msg, File.ReadAllText(log))
+        End Using
+    End Sub
+
+    ''' <summary>The registry kinds the value-type list offers besides DWORD, as RemoteQuery reads them:
+    ''' REG_SZ as is, REG_EXPAND_SZ expanded, REG_MULTI_SZ joined with commas, REG_BINARY as decimal bytes;
+    ''' a missing value is Nothing.</summary>
+    <Fact>
+    Public Sub Rules_RegistryKindsReadAsText()
+        Dim wmi As New WMIQuery("localhost")
+        Const key As String = "SOFTWARE\Example\Inventory Agent"
+        Dim read As Func(Of String, Microsoft.Win32.RegistryValueKind, String) = Function(n, k) wmi.GetRegistryValue(Microsoft.Win32.RegistryHive.LocalMachine, key, n, k)
+        Assert.Equal("2.1.0", read("Version", Microsoft.Win32.RegistryValueKind.String))
+        Assert.Equal("C:\Program Files\Example\Inventory Agent", read("InstallPath", Microsoft.Win32.RegistryValueKind.ExpandString))
+        Assert.Equal("inv1.example.local,inv2.example.local", read("Servers", Microsoft.Win32.RegistryValueKind.MultiString))
+        Assert.Equal("0 44 95 62 134 115 218 1", read("LastRun", Microsoft.Win32.RegistryValueKind.Binary))
+        Assert.Null(read("NoSuchValue", Microsoft.Win32.RegistryValueKind.String))
     End Sub
 
 End Class

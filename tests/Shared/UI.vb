@@ -98,27 +98,34 @@ Public Module UI
     End Function
 
     ''' <summary>
-    ''' Starts a program twice the way users do (run.sh) and returns the window tree once the second
-    ''' copy has had time to start: the first shows its splash, the second only a message box.
+    ''' Starts a program twice the way users do (run.sh): the first copy shows its splash, the second
+    ''' only the trial's message box (titled with the program's name) and no splash of its own.
     ''' </summary>
-    Public Function WindowsOfTwoCopies(ByVal part As String) As String
+    Public Sub AssertSecondCopyRefused(ByVal part As String)
         Dim root As String = AppDomain.CurrentDomain.BaseDirectory
         Do Until File.Exists(Path.Combine(root, "run.sh"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
         Loop
+        Dim name As String = Path.GetFileNameWithoutExtension(Directory.GetFiles(Path.Combine(root, Directory.GetDirectories(root, part & "_*")(0), "src"), "*.vbproj")(0))
+        Dim splash As String = "The application will start in"
+        Dim messageBox As New Text.RegularExpressions.Regex("""" & name & """: \(\)[^\n]*(\n[^\n]*){0,3}\n\s+0x[0-9a-f]+ ""OK""")
         Dim copies As New List(Of Process)
         Try
-            For i As Integer = 1 To 2
-                copies.Add(Process.Start(New ProcessStartInfo("bash", "run.sh " & part) With {.WorkingDirectory = root, .UseShellExecute = False}))
-                Threading.Thread.Sleep(5000)
-            Next
-            Dim tree As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Return tree.StandardOutput.ReadToEnd
+            copies.Add(Process.Start(New ProcessStartInfo("bash", "run.sh " & part) With {.WorkingDirectory = root, .UseShellExecute = False}))
+            WaitFor(Function() Windows().Contains(splash), 60)
+            copies.Add(Process.Start(New ProcessStartInfo("bash", "run.sh " & part) With {.WorkingDirectory = root, .UseShellExecute = False}))
+            WaitFor(Function() messageBox.IsMatch(Windows()), 60)
+            Xunit.Assert.Equal(1, Text.RegularExpressions.Regex.Matches(Windows(), splash).Count)
         Finally
             For Each p As Process In copies
                 If Not p.HasExited Then p.Kill()
             Next
         End Try
+    End Sub
+
+    Private Function Windows() As String
+        Dim tree As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Return tree.StandardOutput.ReadToEnd
     End Function
 
 End Module
