@@ -326,29 +326,29 @@ Partial Public Class frmMain
     Public Function WriteLine(ByVal TextToWrite As String)
 
         SyncLock Me
-            Try
+        Try
 
-                Dim sw1 As System.IO.StreamWriter
+            Dim sw1 As System.IO.StreamWriter
 
-                If File.Exists(Me.LogFile) Then
+            If File.Exists(Me.LogFile) Then
 
-                    sw1 = File.AppendText(Me.LogFile)
+                sw1 = File.AppendText(Me.LogFile)
 
-                Else
-
-
-                    sw1 = File.CreateText(Me.LogFile)
+            Else
 
 
-                End If
+                sw1 = File.CreateText(Me.LogFile)
 
 
-                sw1.WriteLine(TextToWrite)
-                sw1.Close()
+            End If
 
-            Catch ex As Exception
 
-            End Try
+            sw1.WriteLine(TextToWrite)
+            sw1.Close()
+
+        Catch ex As Exception
+
+        End Try
         End SyncLock
     End Function
 
