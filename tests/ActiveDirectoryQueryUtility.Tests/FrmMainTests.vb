@@ -32,46 +32,6 @@ Public Class FrmMainTests
         Return o.GetType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o, Nothing)
     End Function
 
-    ''' <summary>Points at the node, opens the tree's context menu and clicks the item at the end of
-    ''' the captions (sub-menus first).</summary>
-    Private Shared Sub Menu(ByVal f As frmMain, ByVal n As UltraTreeNode, ByVal ParamArray captions() As String)
-        Dim p As New Point(n.Bounds.X + 2, n.Bounds.Y + 2)
-        GetType(Control).GetMethod("OnMouseMove", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.treeAD, {New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0)})
-        Dim strip As ContextMenuStrip = f.treeAD.ContextMenuStrip
-        strip.Show(f.treeAD, p)
-        Dim items As ToolStripItemCollection = strip.Items
-        Dim item As ToolStripMenuItem = Nothing
-        For i As Integer = 0 To captions.Length - 1
-            Dim caption As String = captions(i)
-            item = items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = caption)
-            If i < captions.Length - 1 Then
-                item.ShowDropDown()
-                items = item.DropDownItems
-            End If
-        Next
-        strip.Close()
-        item.PerformClick()
-    End Sub
-
-    ''' <summary>Runs act and returns the texts of the message boxes it shows (each answered OK).</summary>
-    Private Shared Function MessagesDuring(ByVal act As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.GetType.Name = "MessageBoxForm").ToArray
-                                    texts.Add(CStr(m.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m)))
-                                    m.DialogResult = DialogResult.OK
-                                Next
-                            End Sub
-        tm.Start()
-        Try
-            act()
-        Finally
-            tm.Stop()
-        End Try
-        Return texts
-    End Function
-
     Private Shared Function Tab(ByVal f As frmMain) As Searcher
         Return f.tabConSearches.SelectedTab.TabPage.Controls.OfType(Of Searcher).Single
     End Function
@@ -139,7 +99,7 @@ Public Class FrmMainTests
             m.treeAD.ActiveNode = Node(m, "Computers")
             Assert.Equal(5, Node(m, "Computers").Nodes.Count)
             m.UltraCheckEditor1.Checked = False
-            Menu(m, Node(m, "Computers"), "Refresh")
+            Menu(m.treeAD, Node(m, "Computers"), "Refresh")
             Assert.Equal(60, Node(m, "Computers").Nodes.Count)
             UI.Click(m.lblShowHideOptions)
             Assert.Equal("Show Options", m.lblShowHideOptions.Text)
@@ -153,15 +113,15 @@ Public Class FrmMainTests
     Public Sub A3_ContextMenuRefreshCopyNameShowCountExportAndProperties()
         Using f As frmMain = Opened()
             Dim sales As UltraTreeNode = Node(f, "Sales")
-            Menu(f, sales, "Refresh")
+            Menu(f.treeAD, sales, "Refresh")
             Assert.Equal(8, sales.Nodes.Count)
-            Menu(f, sales, "Copy Name")
+            Menu(f.treeAD, sales, "Copy Name")
             Assert.Equal("Sales", Clipboard.GetText)
-            Assert.Equal("User(s): 4", MessagesDuring(Sub() Menu(f, sales, "Show Count", "Users")).Single)
-            Assert.Equal("Server(s): 0", MessagesDuring(Sub() Menu(f, sales, "Show Count", "Servers")).Single)
+            Assert.Equal("User(s): 4", MessagesDuring(Sub() Menu(f.treeAD, sales, "Show Count", "Users")).Single)
+            Assert.Equal("Server(s): 0", MessagesDuring(Sub() Menu(f.treeAD, sales, "Show Count", "Servers")).Single)
             Dim file As String = Path.Combine(Path.GetTempPath, "adq-export-" & Guid.NewGuid.ToString("N") & ".txt")
             UI.OnFileDialog(file)
-            Menu(f, sales, "Export", "Only Workstations...")
+            Menu(f.treeAD, sales, "Export", "Only Workstations...")
             Assert.Equal({"EAST-WS1", "SALES-WS1"}, IO.File.ReadAllLines(file).OrderBy(Function(s) s).ToArray)
             Dim rows As New List(Of String)
             UI.OnDialog(Of Remote_System_Query_Utility.frmProperties)(
@@ -169,7 +129,7 @@ Public Class FrmMainTests
                     rows.AddRange(CType(Field(p, "dsProperties"), DataSet).Tables("Properties").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PropertyName")) & "=" & CStr(r("PropertyValue"))))
                     p.Close()
                 End Sub)
-            Menu(f, sales, "Properties")
+            Menu(f.treeAD, sales, "Properties")
             Assert.Contains("distinguishedName=OU=Sales,DC=example,DC=com", rows)
         End Using
     End Sub
@@ -178,7 +138,7 @@ Public Class FrmMainTests
     Public Sub A3_ConnectToOnTheRootReloadsTheTreeWithTheCredentials()
         Using f As frmMain = Opened()
             Dim root As UltraTreeNode = f.treeAD.GetNodeByKey("Root")
-            Assert.Throws(Of InvalidOperationException)(Sub() Menu(f, Node(f, "Sales"), "Connect To..."))
+            Assert.Throws(Of InvalidOperationException)(Sub() Menu(f.treeAD, Node(f, "Sales"), "Connect To..."))
             UI.OnDialog(Of Remote_System_Query_Utility.frmConnectTo)(
                 Sub(c)
                     CType(Field(c, "UltraOptionSet1"), Object).CheckedIndex = 1
@@ -187,7 +147,7 @@ Public Class FrmMainTests
                     CType(Field(c, "txtPassword"), Control).Text = "Passw0rd"
                     CType(Field(c, "btnOK"), Button).PerformClick()
                 End Sub)
-            Menu(f, root, "Connect To...")
+            Menu(f.treeAD, root, "Connect To...")
             Assert.Equal("aable@example.com", f.UserName)
             Assert.Equal({"East", "Frank Fox", "Gina Gray", "SALES-WS1", "Sales Everyone", "Sales Laser", "Sales Printer Users", "Sales Staff"}, Children(root))
         End Using

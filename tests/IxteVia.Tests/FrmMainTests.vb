@@ -212,11 +212,6 @@ Public Class FrmMainTests
         End Using
     End Sub
 
-    ''' <summary>A control of one of 004's dialogs (Friend there).</summary>
-    Private Shared Function Friendly(Of T)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.GetType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(form), T)
-    End Function
-
     <Fact>
     Public Sub I4_D1_TargetsImportedFromTheDirectoryAreTheComputersUnderTheChosenOU()
         Using f As frmMain = Opened()
@@ -225,18 +220,18 @@ Public Class FrmMainTests
             Loop
             Dim ran As Boolean = False
             UI.OnDialog(Of dlgImport)(Sub(d)
-                                          Friendly(Of Infragistics.Win.UltraWinEditors.UltraOptionSet)(d, "radImportType").CheckedIndex = 1
+                                          d.radImportType.CheckedIndex = 1
                                           ' Once loaded: its load pumps messages while it fills the tree.
                                           UI.OnForm(Function(x) TypeOf x Is frmADExplorer AndAlso CBool(GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(x)),
                                                     Sub(x)
                                                         ran = True
-                                                        Dim tree As Infragistics.Win.UltraWinTree.UltraTree = Friendly(Of Infragistics.Win.UltraWinTree.UltraTree)(x, "treeAD")
+                                                        Dim tree As Infragistics.Win.UltraWinTree.UltraTree = CType(x, frmADExplorer).treeAD
                                                         UI.WaitFor(Function() AllNodes(tree.Nodes).Any(Function(n) n.Text = "Sales"), 10)
                                                         tree.ActiveNode = AllNodes(tree.Nodes).First(Function(n) n.Text = "Sales")
-                                                        Friendly(Of Button)(x, "btnOK").PerformClick()
+                                                        CType(x, frmADExplorer).btnOK.PerformClick()
                                                     End Sub)
-                                          Friendly(Of Button)(d, "btnBrowse").PerformClick()
-                                          Friendly(Of Button)(d, "btnOK").PerformClick()
+                                          d.btnBrowse.PerformClick()
+                                          d.btnOK.PerformClick()
                                       End Sub)
             f.btnImport.PerformClick()
             Assert.True(ran, "the explorer did not open")

@@ -51,46 +51,6 @@ Public Class DirectoryTests
         Return n.Nodes.Cast(Of TreeNode).Select(Function(c) c.Text).OrderBy(Function(s) s).ToArray
     End Function
 
-    ''' <summary>Points at the node, opens the tree's context menu and clicks the item at the end of
-    ''' the captions (sub-menus first).</summary>
-    Private Shared Sub Menu(ByVal x As frmADExplorer, ByVal n As UltraTreeNode, ByVal ParamArray captions() As String)
-        Dim p As New Point(n.Bounds.X + 2, n.Bounds.Y + 2)
-        GetType(Control).GetMethod("OnMouseMove", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(x.treeAD, {New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0)})
-        Dim strip As ContextMenuStrip = x.treeAD.ContextMenuStrip
-        strip.Show(x.treeAD, p)
-        Dim items As ToolStripItemCollection = strip.Items
-        Dim item As ToolStripMenuItem = Nothing
-        For i As Integer = 0 To captions.Length - 1
-            Dim caption As String = captions(i)
-            item = items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = caption)
-            If i < captions.Length - 1 Then
-                item.ShowDropDown()
-                items = item.DropDownItems
-            End If
-        Next
-        strip.Close()
-        item.PerformClick()
-    End Sub
-
-    ''' <summary>Runs act and returns the texts of the message boxes it shows (each answered OK).</summary>
-    Private Shared Function MessagesDuring(ByVal act As Action) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.GetType.Name = "MessageBoxForm").ToArray
-                                    texts.Add(CStr(m.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m)))
-                                    m.DialogResult = DialogResult.OK
-                                Next
-                            End Sub
-        tm.Start()
-        Try
-            act()
-        Finally
-            tm.Stop()
-        End Try
-        Return texts
-    End Function
-
     ''' <summary>Connect To on the root, in the explorer's dialog (004's: 003's own is not the one it
     ''' opens), by domain name (ldapPath Nothing) or by LDAP path.</summary>
     Private Shared Sub ConnectTo(ByVal x As frmADExplorer, ByVal ldapPath As String, ByVal user As String, ByVal password As String)
@@ -103,7 +63,7 @@ Public Class DirectoryTests
                                         c.txtPassword.Text = password
                                         c.btnOK.PerformClick()
                                     End Sub)
-        Menu(x, x.treeAD.GetNodeByKey("Root"), "Connect To...")
+        Menu(x.treeAD, x.treeAD.GetNodeByKey("Root"), "Connect To...")
     End Sub
 
     Private Shared Function Targets(ByVal f As Form1) As String()
@@ -140,7 +100,7 @@ Public Class DirectoryTests
                     Assert.Equal(Sales, x.txtCurrentSelection.Text)
                     x.treeAD.ActiveNode = Node(x, "Computers")
                     Assert.Empty(Children(Node(x, "Computers")))
-                    Menu(x, root, "Refresh")
+                    Menu(x.treeAD, root, "Refresh")
                     Assert.Equal({"Builtin", "Computers", "Domain Controllers", "Member Servers", "Sales", "Users"}, Children(root))
                     Assert.Equal(0, icon("Users"))
                     Assert.Equal(1, icon("Sales"))
@@ -151,11 +111,11 @@ Public Class DirectoryTests
     Public Sub D1_ShowCountGivesEachKindUnderTheNode()
         Explore(Sub(x)
                     Dim n As UltraTreeNode = Node(x, "Sales")
-                    Assert.Equal("Workstation(s): 2", MessagesDuring(Sub() Menu(x, n, "Show Count", "Workstations")).Single)
-                    Assert.Equal("Server(s): 0", MessagesDuring(Sub() Menu(x, n, "Show Count", "Servers")).Single)
-                    Assert.Equal("User(s): 4", MessagesDuring(Sub() Menu(x, n, "Show Count", "Users")).Single)
-                    Assert.Equal("Group(s): 5", MessagesDuring(Sub() Menu(x, n, "Show Count", "Groups")).Single)
-                    Assert.Equal("Organizational Unit(s): 2", MessagesDuring(Sub() Menu(x, n, "Show Count", "Organizational Units")).Single)
+                    Assert.Equal("Workstation(s): 2", MessagesDuring(Sub() Menu(x.treeAD, n, "Show Count", "Workstations")).Single)
+                    Assert.Equal("Server(s): 0", MessagesDuring(Sub() Menu(x.treeAD, n, "Show Count", "Servers")).Single)
+                    Assert.Equal("User(s): 4", MessagesDuring(Sub() Menu(x.treeAD, n, "Show Count", "Users")).Single)
+                    Assert.Equal("Group(s): 5", MessagesDuring(Sub() Menu(x.treeAD, n, "Show Count", "Groups")).Single)
+                    Assert.Equal("Organizational Unit(s): 2", MessagesDuring(Sub() Menu(x.treeAD, n, "Show Count", "Organizational Units")).Single)
                 End Sub)
     End Sub
 
@@ -165,7 +125,7 @@ Public Class DirectoryTests
             Function(x, t, caption)
                 Dim file As String = Path.Combine(Path.GetTempPath, "ad-export-" & Guid.NewGuid.ToString("N") & ".txt")
                 UI.OnFileDialog(file)
-                Menu(x, Node(x, t), "Export", caption)
+                Menu(x.treeAD, Node(x, t), "Export", caption)
                 Return IO.File.ReadAllLines(file).OrderBy(Function(s) s).ToArray
             End Function
         Explore(Sub(x)
@@ -189,7 +149,7 @@ Public Class DirectoryTests
                                                      rows.AddRange(p.dsProperties.Tables("Properties").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("PropertyName")) & "=" & CStr(r("PropertyValue"))))
                                                      p.btnOK.PerformClick()
                                                  End Sub)
-                    Menu(x, Node(x, "Sales"), "Properties")
+                    Menu(x.treeAD, Node(x, "Sales"), "Properties")
                 End Sub)
         Assert.Contains("name=Sales", rows)
         Assert.Contains("objectClass=organizationalUnit", rows)
@@ -204,7 +164,7 @@ Public Class DirectoryTests
                           Dim root As UltraTreeNode = x.treeAD.GetNodeByKey("Root")
                           Assert.Equal("Root (example.com)", root.Text)
                           Assert.Equal(6, root.Nodes.Count)
-                          Assert.Empty(MessagesDuring(Sub() Menu(x, root, "Refresh")))
+                          Assert.Empty(MessagesDuring(Sub() Menu(x.treeAD, root, "Refresh")))
                           Assert.Equal(6, root.Nodes.Count)
                           x.treeAD.ActiveNode = root
                           Assert.Equal("LDAP://example.com", x.CurrentPath)

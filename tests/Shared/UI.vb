@@ -128,4 +128,44 @@ Public Module UI
         Return tree.StandardOutput.ReadToEnd
     End Function
 
+    ''' <summary>Points at the node, opens the tree's context menu and clicks the item at the end of
+    ''' the captions (sub-menus first).</summary>
+    Public Sub Menu(ByVal tree As Control, ByVal n As Infragistics.Win.UltraWinTree.UltraTreeNode, ByVal ParamArray captions() As String)
+        Dim p As New Drawing.Point(n.Bounds.X + 2, n.Bounds.Y + 2)
+        GetType(Control).GetMethod("OnMouseMove", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(tree, {New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0)})
+        Dim strip As ContextMenuStrip = tree.ContextMenuStrip
+        strip.Show(tree, p)
+        Dim items As ToolStripItemCollection = strip.Items
+        Dim item As ToolStripMenuItem = Nothing
+        For i As Integer = 0 To captions.Length - 1
+            Dim caption As String = captions(i)
+            item = items.OfType(Of ToolStripMenuItem).First(Function(m) m.Text = caption)
+            If i < captions.Length - 1 Then
+                item.ShowDropDown()
+                items = item.DropDownItems
+            End If
+        Next
+        strip.Close()
+        item.PerformClick()
+    End Sub
+
+    ''' <summary>Runs act and returns the texts of the message boxes it shows (each answered OK).</summary>
+    Public Function MessagesDuring(ByVal act As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.GetType.Name = "MessageBoxForm").ToArray
+                                    texts.Add(CStr(m.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m)))
+                                    m.DialogResult = DialogResult.OK
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            act()
+        Finally
+            tm.Stop()
+        End Try
+        Return texts
+    End Function
+
 End Module
