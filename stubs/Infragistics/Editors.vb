@@ -465,9 +465,12 @@ Namespace Infragistics.Win.UltraWinMaskedEdit
                     ControlPaint.DrawScrollButton(e.Graphics, New Rectangle(0, 0, _spin.Width, h), ScrollButton.Up, ButtonState.Normal)
                     ControlPaint.DrawScrollButton(e.Graphics, New Rectangle(0, h, _spin.Width, _spin.Height - h), ScrollButton.Down, ButtonState.Normal)
                 End Sub
+            ' The buttons are part of the editor: pressing one focuses it, so that leaving it validates (bindings write).
             AddHandler _spin.MouseDown,
                 Sub(s, e)
-                    If e.Button = MouseButtons.Left Then Spin(If(e.Y < _spin.Height \ 2, UltraWinEditors.SpinButtonItem.NextItem, UltraWinEditors.SpinButtonItem.PreviousItem))
+                    If e.Button <> MouseButtons.Left Then Return
+                    _box.Focus()
+                    Spin(If(e.Y < _spin.Height \ 2, UltraWinEditors.SpinButtonItem.NextItem, UltraWinEditors.SpinButtonItem.PreviousItem))
                 End Sub
             AddHandler _spin.Resize, Sub(s, e) _spin.Invalidate()
             Controls.Add(_box)

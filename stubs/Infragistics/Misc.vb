@@ -49,7 +49,8 @@ Namespace Infragistics.Win.Misc
         Public Property BackColorInternal As Color
     End Class
 
-    ''' <summary>A GroupBox: Controls holds only the caller's controls; Text is the caption.</summary>
+    ''' <summary>A GroupBox: Controls holds only the caller's controls; Text is the caption. Without
+    ''' text it has no caption band: its controls fill all but a one-pixel border.</summary>
     Public Class UltraGroupBox
         Inherits GroupBox
         Implements ISupportInitialize
@@ -57,6 +58,21 @@ Namespace Infragistics.Win.Misc
         Public Property HeaderAppearance As New Appearance()
         Public Property ViewStyle As GroupBoxViewStyle
         Public Property BorderStyle As GroupBoxBorderStyle
+
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                If Text <> "" Then Return MyBase.DisplayRectangle
+                Return New Rectangle(1, 1, Math.Max(0, Width - 2), Math.Max(0, Height - 2))
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Text <> "" Then
+                MyBase.OnPaint(e)
+            Else
+                ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
+            End If
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -208,7 +208,8 @@ Namespace Infragistics.Win.UltraWinTree
     ''' <summary>
     ''' A TreeView. The active node is the TreeView's selected node: setting ActiveNode, or the user
     ''' selecting a node, raises BeforeActivate (cancelable) and then AfterActivate, synchronously.
-    ''' A user selection also selects the node (SelectedNodes) unless SelectionType is None.
+    ''' A user selection also selects the node (SelectedNodes) unless SelectionType is None. Removing
+    ''' the active node leaves no node active.
     ''' MouseEnterElement is raised when the mouse moves onto another node (or off the nodes).
     ''' </summary>
     Public Class UltraTree
@@ -286,6 +287,19 @@ Namespace Infragistics.Win.UltraWinTree
         End Property
 
         Protected Overrides Sub OnBeforeSelect(e As TreeViewCancelEventArgs)
+            ' The TreeView selects a neighbour of a removed selected node (Index -1 while it is being
+            ' removed); removing the active node activates none.
+            If MyBase.SelectedNode IsNot Nothing AndAlso MyBase.SelectedNode.Index = -1 Then
+                e.Cancel = True
+                _active = Nothing
+                _settingActive = True
+                Try
+                    SelectedNode = Nothing
+                Finally
+                    _settingActive = False
+                End Try
+                Return
+            End If
             MyBase.OnBeforeSelect(e)
             If _settingActive OrElse e.Cancel Then Return
             Dim n As UltraTreeNode = TryCast(e.Node, UltraTreeNode)

@@ -400,7 +400,7 @@ Public Class FrmMainTests
             UI.Click(f.lblViewLog)
             Assert.True(said)
             OptionsMenu(f, "Log File")
-            Assert.True(f.pnlLogFile.Visible)
+            Assert.True(UI.InView(f.txtLogFileLoc) AndAlso UI.InView(f.btnLogFileBrowse), "the log file's box and button are cut off")
             UI.OnFileDialog(other)
             f.btnLogFileBrowse.PerformClick()
             Assert.Equal(other, GetSetting("IxteVia", Section, "LogFileLocation"))
@@ -417,17 +417,27 @@ Public Class FrmMainTests
         Dim saved As String = Path.Combine(Microsoft.VisualBasic.FileIO.SpecialDirectories.CurrentUserApplicationData, name & ".xml")
         Try
             Using f As frmMain = Opened("localhost", "127.0.0.2")
+                ' How many at once and the time-out set with the spin buttons only.
+                f.TabCon1.SelectedTab = f.TabCon1.Tabs(4)
+                f.chkUseTimeout.Checked = True
+                UI.Spin(f.txtHowManyAtOnce, True)
+                UI.Spin(f.txtTimeOut, False)
                 UI.Click(f.lblSave)
-                Assert.True(f.pnlSave.Visible)
+                Assert.True(UI.InView(f.ddSave) AndAlso UI.InView(f.btnSave), "the save box and button are cut off")
+                f.ddSave.Focus()
                 f.ddSave.Text = name
                 f.btnSave.PerformClick()
                 Assert.True(File.Exists(saved))
                 Target(f, 0)("TargetName") = "changed"
                 f.txtPassword.Text = "secret"
+                f.txtHowManyAtOnce.Text = "5"
+                f.txtTimeOut.Text = "5"
                 UI.Click(f.lblLoad)
+                Assert.True(UI.InView(f.ddLoad) AndAlso UI.InView(f.btnLoad), "the load box and button are cut off")
                 f.ddLoad.Text = name
                 f.btnLoad.PerformClick()
                 Assert.Equal({"localhost", "127.0.0.2"}, f.dsRemoteInstall.Tables("Targets").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TargetName"))))
+                Assert.Equal({"2", "9"}, {f.txtHowManyAtOnce.Text, f.txtTimeOut.Text})
                 Assert.Equal("", f.txtPassword.Text)
                 Dim listed As String() = Nothing
                 UI.OnDialog(Of dlgSavedItems)(Sub(d)

@@ -185,6 +185,8 @@ Public Class DirectoryTests
     Public Sub WrongPasswordLeavesAnEmptyTreeAndTheImportFailsButImportStaysUsable()
         Using f As Form1 = UI.Shown(New Form1)
             Dim shown As List(Of String) = MessagesDuring(Sub() Browse(f, Sub(x)
+                                                                            ' A child node active while the tree is cleared activates no other node (each would be read again).
+                                                                            x.treeAD.ActiveNode = Node(x, "Computers")
                                                                             ConnectTo(x, Nothing, "aable", "wrong")
                                                                             Assert.Empty(Children(x.treeAD.GetNodeByKey("Root")))
                                                                         End Sub))

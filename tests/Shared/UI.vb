@@ -68,6 +68,17 @@ Public Module UI
         GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(spinner, {New MouseEventArgs(MouseButtons.Left, 1, 1, If(up, 1, spinner.Height - 1), 0)})
     End Sub
 
+    ''' <summary>Whether the whole control can be seen: shown, and inside the client area of each of its parents.</summary>
+    Public Function InView(ByVal c As Control) As Boolean
+        Dim r As Drawing.Rectangle = c.RectangleToScreen(c.ClientRectangle)
+        Dim p As Control = c.Parent
+        Do While p IsNot Nothing
+            If Not p.RectangleToScreen(p.ClientRectangle).Contains(r) Then Return False
+            p = p.Parent
+        Loop
+        Return c.Visible
+    End Function
+
     ''' <summary>All cell texts of an .xls file, tab-separated.</summary>
     Public Function XlsText(ByVal file As String) As String
         Using s As New FileStream(file, FileMode.Open, FileAccess.Read)
