@@ -1,7 +1,7 @@
 #!/bin/sh
 # Starts the stand-in for the example domain's controller: Debian's slapd on 127.0.0.1:$DS_LDAP_PORT
-# (3899 unless set), with a fresh database seeded from seed.ldif. Does nothing when it is already
-# running. Prints the settings the programs need as export lines on stdout, so either
+# (3899 unless set), with a fresh database seeded from seed.ldif, and the domain's name in /etc/hosts.
+# Does nothing when it is already running. Prints the settings the programs need as export lines on stdout, so either
 #   stubs/ldap/start.sh >/dev/null && . stubs/ldap/env.sh     or     eval "$(stubs/ldap/start.sh)"
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
@@ -41,4 +41,6 @@ else
 	done
 	echo "slapd started (pid $(cat "$RUN/slapd.pid"), ldap://$DS_SERVER/, run dir $RUN)" >&2
 fi
+# As a domain's DNS does, the domain's name resolves to its server while it runs (stop.sh takes the line out).
+grep -q "# stubs/ldap$" /etc/hosts || echo "${DS_SERVER%:*} $DS_DOMAIN # stubs/ldap" >> /etc/hosts
 echo "export DS_DOMAIN=$DS_DOMAIN DS_NETBIOS=$DS_NETBIOS DS_BASE_DN=$DS_BASE_DN DS_SERVER=$DS_SERVER"

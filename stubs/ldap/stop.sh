@@ -1,6 +1,7 @@
 #!/bin/sh
 # Stops the slapd that start.sh started (by the pid in its run directory) and removes the run
-# directory with its database. Does nothing when it is not running.
+# directory with its database, and takes the domain's name out of /etc/hosts. Does nothing when it is
+# not running.
 HERE=$(cd "$(dirname "$0")" && pwd)
 . "$HERE/env.sh"
 RUN=$DS_LDAP_RUN
@@ -16,3 +17,5 @@ if [ -f "$RUN/slapd.pid" ]; then
 	fi
 fi
 rm -rf "$RUN"
+hosts=$(grep -v "# stubs/ldap$" /etc/hosts)
+printf '%s\n' "$hosts" > /etc/hosts

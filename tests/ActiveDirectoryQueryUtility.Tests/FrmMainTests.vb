@@ -153,6 +153,32 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    ''' <summary>The domain's name typed into Connect To's domain box resolves (stubs/ldap/start.sh has it
+    ''' in /etc/hosts), so leaving the box asks for nothing; a wrong password leaves an empty tree.</summary>
+    <Fact>
+    Public Sub A3_ConnectToByTheDomainsNameTypedIntoTheDomainBox()
+        Using f As frmMain = Opened()
+            Dim root As UltraTreeNode = f.treeAD.GetNodeByKey("Root")
+            For Each password As String In {"wrong", "Passw0rd"}
+                Dim typed As String = Nothing
+                UI.OnDialog(Of Remote_System_Query_Utility.frmConnectTo)(
+                    Sub(c)
+                        Dim domain As Control = CType(Field(c, "ddDomainNames"), Control)
+                        domain.Focus()
+                        domain.Text = "example.com"
+                        CType(Field(c, "txtUserName"), Control).Focus()
+                        typed = domain.Text
+                        CType(Field(c, "txtUserName"), Control).Text = "EXAMPLE\Administrator"
+                        CType(Field(c, "txtPassword"), Control).Text = password
+                        CType(Field(c, "btnOK"), Button).PerformClick()
+                    End Sub)
+                Assert.Empty(MessagesDuring(Sub() Menu(f.treeAD, root, "Connect To...")))
+                Assert.Equal("example.com", typed)
+                Assert.Equal(If(password = "wrong", 0, 6), root.Nodes.Count)
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub A4_LookInBrowseOpensAtTheLocationAndTheChosenObjectBecomesIt()
         Using f As frmMain = Opened()
