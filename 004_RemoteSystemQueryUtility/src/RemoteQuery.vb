@@ -163,6 +163,7 @@ Public Class RemoteQuery
                 qt.isComplete = True
                 row.EndEdit()
                 dr.EndEdit()
+                CompleteIfLastRow()
                 Exit Sub
             End If
             row.EndEdit()
@@ -177,6 +178,7 @@ Public Class RemoteQuery
             End If
             IsComplete = True
             qt.isComplete = True
+            CompleteIfLastRow()
             Exit Sub
         End Try
 
@@ -240,6 +242,7 @@ Public Class RemoteQuery
                 'Eat error
             End Try
 
+            CompleteIfLastRow()
             Exit Sub
         End If
 
@@ -609,14 +612,7 @@ Public Class RemoteQuery
             m_frm.progOverall.Value += 1
         Catch : End Try
 
-        Try
-            If rowIndex = m_frm.dsRemoteInstall.Tables("Targets").Rows.Count - 1 Then 'assumes that the targets are being queried in order
-                m_frm.progOverall.Value = m_frm.progOverall.Maximum
-                m_frm.DeploymentCompleted()
-            End If
-        Catch ex As Exception
-
-        End Try
+        CompleteIfLastRow()
 
         If Not SubtractedAlready Then
             m_frm.SetInstances(-1)
@@ -628,6 +624,18 @@ Public Class RemoteQuery
         m_frm.grdDeployProgress.Refresh()
 
         wmi.Dispose()
+    End Sub
+
+    ''' <summary>The run completes when the last target's query ends, whichever way it ends.</summary>
+    Private Sub CompleteIfLastRow()
+        Try
+            If rowIndex = m_frm.dsRemoteInstall.Tables("Targets").Rows.Count - 1 Then 'assumes that the targets are being queried in order
+                m_frm.progOverall.Value = m_frm.progOverall.Maximum
+                m_frm.DeploymentCompleted()
+            End If
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Function QuoteArgument(ByVal value As String) As String

@@ -393,10 +393,14 @@ Public Class frmADExplorer
 
                 If type = ADObjectCategory.Person Then
                     mysearcher.Filter = "(&(objectClass=user)(!objectClass=computer))"
+                ElseIf type = ADObjectCategory.Computer Then
+                    mysearcher.Filter = "(&(objectClass=computer)(!operatingSystem=*Server*))"
                 ElseIf type = ADObjectCategory.Server Then
                     mysearcher.Filter = "(&(objectClass=computer)(operatingSystem=*Server*))"
                 ElseIf type = ADObjectCategory.DomainController Then
                     mysearcher.Filter = "(&(objectClass=computer)(operatingSystem=*Server*)(isCriticalSystemObject=TRUE))"
+                ElseIf type = ADObjectCategory.GlobalGroup Then
+                    mysearcher.Filter = "(&(objectClass=group)(groupType:1.2.840.113556.1.4.803:=2))"
                 ElseIf type = ADObjectCategory.Other Then
                     mysearcher.Filter = String.Empty
                 Else

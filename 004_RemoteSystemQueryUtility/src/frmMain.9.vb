@@ -240,8 +240,8 @@ Partial Public Class frmMain
         ' than at row 0.
         Dim LoopStart As Integer = LastRow
         For i As Integer = LoopStart To dsRemoteInstall.Tables("Targets").Rows.Count - 1
-            ' The loop ends at the first target past index 10; later rows are not queried.
-            If i > 10 Then
+            ' The loop ends at the eleventh target (index 10); later rows are not queried.
+            If i >= 10 Then
                 MsgBox("The trial version is limited to 10 systems")
                 Exit For
             End If
@@ -570,6 +570,7 @@ Partial Public Class frmMain
     ''' errors are ignored.
     ''' </summary>
     Public Function WriteLine(ByVal TextToWrite As String)
+        SyncLock Me
         Try
             Dim objWriter As StreamWriter
             If File.Exists(LogFile) Then
@@ -583,6 +584,7 @@ Partial Public Class frmMain
         Catch ex As Exception
 
         End Try
+        End SyncLock
 
     End Function
 

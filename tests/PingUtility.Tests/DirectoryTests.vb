@@ -130,6 +130,8 @@ Public Class DirectoryTests
             End Function
         Explore(Sub(x)
                     Assert.Equal({"EAST-WS1", "SALES-WS1"}, export(x, "Sales", "Only Workstations..."))
+                    Assert.Empty(export(x, "Member Servers", "Only Workstations..."))
+                    Assert.Equal({"East Managers", "Sales Staff"}, export(x, "Sales", "Only Global Groups..."))
                     Assert.Equal({"Frank Fox", "Gina Gray", "Hank Hill", "Iris Ives"}, export(x, "Sales", "Only Users..."))
                     Assert.Equal({"East", "Sales"}, export(x, "Sales", "Only Organizational Units..."))
                     Assert.Equal({"DC1", "DC2"}, export(x, "Domain Controllers", "Only Domain Controllers..."))

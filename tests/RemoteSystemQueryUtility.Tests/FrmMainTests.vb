@@ -197,7 +197,8 @@ Public Class FrmMainTests
     Public Sub R5_QueryOfTwoHostsAndAnUnknownNameGivesTheHostFilesValues()
         Dim log As String = Path.GetTempFileName
         File.Delete(log)
-        Using f As frmMain = Opened("nosuchhost.invalid", "localhost", "127.0.0.2")
+        ' The unknown name last: the run completes however its last target ends.
+        Using f As frmMain = Opened("localhost", "127.0.0.2", "nosuchhost.invalid")
             f.LogFile = log
             f.txtHowManyAtOnce.Text = "3"
             CheckAllItems(f)
@@ -217,7 +218,7 @@ Public Class FrmMainTests
             WaitAllDone(f)
             UI.WaitFor(Function() f.lblDeploymentProgress.Text = "Query Complete")
 
-            Assert.StartsWith("Unavailable: Host not Found", CStr(Target(f, 0)("TargetStatus")))
+            Assert.StartsWith("Unavailable: Host not Found", CStr(Target(f, 2)("TargetStatus")))
             Dim l As DataRow = Result(f, "localhost"), v As DataRow = Result(f, "127.0.0.2")
             Assert.Equal("Complete", CStr(l("Status")))
             Assert.Equal("notepad", l("File - Name"))
@@ -245,7 +246,13 @@ Public Class FrmMainTests
             Assert.Equal(3, f.progOverall.Value)
             Dim text As String = File.ReadAllText(log)
             Assert.Contains("nosuchhost.invalid,Pinging,Unavailable: Host not Found", text)
-            Assert.Contains("localhost,REGISTRY,COMPLETE", text)
+            ' Three at once write the log together; no line is lost.
+            For Each host As String In {"localhost", "127.0.0.2"}
+                For Each category As String In {"FILE SYSTEM", "REGISTRY", "SERVICE", "COMPUTER", "OPERATING SYSTEM", "NETWORK", "PRINTER", "READ TEXT FILE"}
+                    Assert.Contains(host & "," & category & ",QUERY STARTED", text)
+                    Assert.Contains(host & "," & category & ",COMPLETE", text)
+                Next
+            Next
         End Using
     End Sub
 
@@ -292,14 +299,24 @@ Public Class FrmMainTests
     Public Sub R8_SaveAndLoadAQuery()
         Dim name As String = "test-" & Guid.NewGuid.ToString("N")
         Using f As frmMain = Opened("127.0.0.2")
+            ' How many at once and the time-out set with the spin buttons only.
+            f.TabCon1.SelectedTab = f.TabCon1.Tabs(4)
+            UI.Spin(f.txtHowManyAtOnce, True)
+            UI.Spin(f.txtTimeout, True)
             UI.Click(f.lblSave)
+            Assert.True(UI.InView(f.ddSave) AndAlso UI.InView(f.btnSave), "the save box and button are cut off")
+            f.ddSave.Focus()
             f.ddSave.Text = name
             f.btnSave.PerformClick()
             f.dsRemoteInstall.Tables("Targets").Rows(0)("TargetName") = "changed"
+            f.txtHowManyAtOnce.Text = "5"
+            f.txtTimeout.Text = "5"
             UI.Click(f.lblLoad)
+            Assert.True(UI.InView(f.ddLoad) AndAlso UI.InView(f.btnLoad), "the load box and button are cut off")
             f.ddLoad.Text = name
             f.btnLoad.PerformClick()
             Assert.Equal("127.0.0.2", Target(f, 0)("TargetName"))
+            Assert.Equal({"2", "2"}, {f.txtHowManyAtOnce.Text, f.txtTimeout.Text})
             File.Delete(Path.Combine(Microsoft.VisualBasic.FileIO.SpecialDirectories.CurrentUserApplicationData, name & ".xml"))
         End Using
     End Sub
@@ -309,7 +326,7 @@ Public Class FrmMainTests
         Dim log As String = Path.Combine(Path.GetTempPath, "rsq-" & Guid.NewGuid.ToString("N") & ".log")
         Using f As frmMain = Opened("localhost")
             OptionsMenu(f, "Log File")
-            Assert.True(f.pnlLogFile.Visible)
+            Assert.True(UI.InView(f.txtLogFileLoc) AndAlso UI.InView(f.btnLogFileBrowse), "the log file's box and button are cut off")
             UI.OnFileDialog(log)
             f.btnLogFileBrowse.PerformClick()
             Assert.Equal(log, GetSetting("IxteVia", "Remote System Query Utility", "LogFileLocation"))
@@ -372,6 +389,8 @@ Public Class FrmMainTests
             Query(f)
             UI.WaitFor(Function() CStr(Target(f, 0)("TargetStatus")).StartsWith("Unable"), 10)
             Assert.Equal("Unable to connect: Access is denied. (Exception from HRESULT: 0x80070005 (E_ACCESSDENIED))", Target(f, 0)("TargetStatus"))
+            ' The failed login on the last target completes the run, so the password can be changed.
+            UI.WaitFor(Function() f.lblDeploymentProgress.Text = "Query Complete" AndAlso f.btnBack.Enabled, 10)
         End Using
     End Sub
 
@@ -438,6 +457,21 @@ Public Class FrmMainTests
             Assert.True(listed, "not listed")
             Assert.False(IO.File.Exists(file))
             Assert.False(left, "still listed")
+        End Using
+    End Sub
+
+    ''' <summary>The trial queries 10 systems: the 11th and later targets are not queried.</summary>
+    <Fact>
+    Public Sub TrialStopsAfterTenTargets()
+        Using f As frmMain = Opened(Enumerable.Range(0, 12).Select(Function(i) "n" & i & ".invalid").ToArray)
+            f.txtHowManyAtOnce.Text = "20"
+            Dim shown As List(Of String) = UI.MessagesDuring(Sub()
+                                                                  Query(f)
+                                                                  UI.WaitFor(Function() Not IsDBNull(Target(f, 9)("TargetStatus")))
+                                                                  UI.Pump(300)
+                                                              End Sub)
+            Assert.Equal({"The trial version is limited to 10 systems"}, shown)
+            Assert.Equal(DBNull.Value, Target(f, 10)("TargetAction"))
         End Using
     End Sub
 
