@@ -1,7 +1,8 @@
 #!/bin/sh
 # Starts the stand-in for the example domain's controller: Debian's slapd on 127.0.0.1:$DS_LDAP_PORT
 # (3899 unless set), with a fresh database seeded from seed.ldif, and the domain's name in /etc/hosts.
-# Does nothing when it is already running. Prints the settings the programs need as export lines on stdout, so either
+# Does nothing when it is already running. Prints the settings the programs need as export lines on
+# stdout, so either
 #   stubs/ldap/start.sh >/dev/null && . stubs/ldap/env.sh     or     eval "$(stubs/ldap/start.sh)"
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
