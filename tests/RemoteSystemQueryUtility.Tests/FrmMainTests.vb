@@ -103,8 +103,8 @@ Public Class FrmMainTests
 
     ''' <summary>Answers the next message box (as UI.OnMessageBox, with a timer Dispose stops).</summary>
     Private Shared Sub Answer(ByVal result As DialogResult)
-        WhenTrue(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm"),
-                 Sub() Application.OpenForms.Cast(Of Form).First(Function(x) x.Visible AndAlso x.GetType.Name = "MessageBoxForm").DialogResult = result)
+        WhenTrue(Function() Application.OpenForms.Cast(Of Form).Any(Function(x) UI.Ready(x) AndAlso x.GetType.Name = "MessageBoxForm"),
+                 Sub() Application.OpenForms.Cast(Of Form).First(Function(x) UI.Ready(x) AndAlso x.GetType.Name = "MessageBoxForm").DialogResult = result)
     End Sub
 
     Private Shared Function Names(ByVal f As frmMain) As String()
@@ -324,16 +324,22 @@ Public Class FrmMainTests
     <Fact>
     Public Sub R9_ChangedLogFileGetsTheRun()
         Dim log As String = Path.Combine(Path.GetTempPath, "rsq-" & Guid.NewGuid.ToString("N") & ".log")
-        Using f As frmMain = Opened("localhost")
-            OptionsMenu(f, "Log File")
-            Assert.True(UI.InView(f.txtLogFileLoc) AndAlso UI.InView(f.btnLogFileBrowse), "the log file's box and button are cut off")
-            UI.OnFileDialog(log)
-            f.btnLogFileBrowse.PerformClick()
-            Assert.Equal(log, GetSetting("IxteVia", "Remote System Query Utility", "LogFileLocation"))
-            Query(f)
-            WaitAllDone(f)
-            Assert.Contains("Query Started", File.ReadAllText(log))
-        End Using
+        Dim kept As String = GetSetting("IxteVia", "Remote System Query Utility", "LogFileLocation", "")
+        Try
+            Using f As frmMain = Opened("localhost")
+                OptionsMenu(f, "Log File")
+                Assert.True(UI.InView(f.txtLogFileLoc) AndAlso UI.InView(f.btnLogFileBrowse), "the log file's box and button are cut off")
+                UI.OnFileDialog(log)
+                f.btnLogFileBrowse.PerformClick()
+                Assert.Equal(log, GetSetting("IxteVia", "Remote System Query Utility", "LogFileLocation"))
+                Query(f)
+                WaitAllDone(f)
+                Assert.Contains("Query Started", File.ReadAllText(log))
+            End Using
+        Finally
+            SaveSetting("IxteVia", "Remote System Query Utility", "LogFileLocation", kept)
+            File.Delete(log)
+        End Try
     End Sub
 
     <Fact>

@@ -10,11 +10,17 @@ Public Module UI
         Return f
     End Function
 
-    ''' <summary>Runs act on the first open form that match accepts, once it shows (a modal dialog).</summary>
+    ''' <summary>Whether the form has raised Shown, so its Load has ended: under Mono a dialog is already
+    ''' visible and open while its Load runs (and pumps messages).</summary>
+    Public Function Ready(ByVal f As Form) As Boolean
+        Return f.Visible AndAlso CBool(GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
+
+    ''' <summary>Runs act on the first open form that match accepts, once it is Ready (a modal dialog).</summary>
     Public Sub OnForm(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso match(x))
+                                Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) Ready(x) AndAlso match(x))
                                 If f IsNot Nothing Then
                                     tm.Stop()
                                     act(f)
@@ -165,7 +171,7 @@ Public Module UI
         Dim texts As New List(Of String)
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible AndAlso o.GetType.Name = "MessageBoxForm").ToArray
+                                For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) Ready(o) AndAlso o.GetType.Name = "MessageBoxForm").ToArray
                                     texts.Add(CStr(m.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(m)))
                                     m.DialogResult = DialogResult.OK
                                 Next
