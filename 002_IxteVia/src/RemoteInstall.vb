@@ -196,7 +196,8 @@ Public Class RemoteInstall
         Catch ex As Exception
 
         End Try
-        If rowIndex = m_frm.dsRemoteInstall.Tables("Targets").Rows.Count - 1 Then
+        ' The last target deployed to: the table's last row, or the tenth where the trial stops.
+        If rowIndex = Math.Min(m_frm.dsRemoteInstall.Tables("Targets").Rows.Count, 10) - 1 Then
             m_frm.DeploymentCompleted()
         End If
     End Sub

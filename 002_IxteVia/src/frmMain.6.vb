@@ -133,8 +133,9 @@ Partial Public Class frmMain
 
         StartTime.Refresh()
 
-        ' This only warns; a date and time in the past is still kept.
-        If CDate(calScheduleDate.Text & " " & StartTime.Text) <= Now Then
+        ' This only warns; a date and time in the past is still kept. A time TimeFromString could not
+        ' read has had its message.
+        If theTime IsNot Nothing AndAlso CDate(calScheduleDate.Text & " " & StartTime.Text) <= Now Then
             MsgBox("You must enter a date and time that is greater than " & Now.ToShortDateString & " " & Now.ToShortTimeString)
         End If
 

@@ -629,7 +629,8 @@ Public Class RemoteQuery
     ''' <summary>The run completes when the last target's query ends, whichever way it ends.</summary>
     Private Sub CompleteIfLastRow()
         Try
-            If rowIndex = m_frm.dsRemoteInstall.Tables("Targets").Rows.Count - 1 Then 'assumes that the targets are being queried in order
+            ' The last target queried: the table's last row, or the tenth where the trial stops.
+            If rowIndex = Math.Min(m_frm.dsRemoteInstall.Tables("Targets").Rows.Count, 10) - 1 Then 'assumes that the targets are being queried in order
                 m_frm.progOverall.Value = m_frm.progOverall.Maximum
                 m_frm.DeploymentCompleted()
             End If

@@ -499,7 +499,8 @@ Public Class FrmMainTests
         End Using
     End Sub
 
-    ''' <summary>The trial handles 10 systems: the 11th and later targets are not deployed to.</summary>
+    ''' <summary>The trial handles 10 systems: the 11th and later targets are not deployed to, and the
+    ''' run completes with the tenth.</summary>
     <Fact>
     Public Sub TrialStopsAfterTenTargets()
         Using f As frmMain = Opened(Enumerable.Range(0, 12).Select(Function(i) "n" & i & ".invalid").ToArray)
@@ -510,10 +511,30 @@ Public Class FrmMainTests
                                                                         m.DialogResult = DialogResult.OK
                                                                     End Sub)
             Deploy(f)
-            UI.WaitFor(Function() Status(f, 9) = "Unavailable")
+            UI.WaitFor(Function() f.lblDeploymentProgress.Text = "Deployment Complete")
             UI.Pump(300)
+            Assert.Equal("Unavailable", Status(f, 9))
             Assert.True(said)
             Assert.Null(Status(f, 10))
+        End Using
+    End Sub
+
+    ''' <summary>Leaving the start-time box: text that is no time gets TimeFromString's one message
+    ''' and stays as typed; a time already past today gets the warning.</summary>
+    <Fact>
+    Public Sub ScheduleTimeThatIsNoTimeGetsOneMessageAndAPastTimeAWarning()
+        Using f As frmMain = Opened()
+            f.TabCon1.SelectedTab = f.TabCon1.Tabs(4)
+            f.chkSchedule.Checked = True
+            f.calScheduleDate.Value = Today.ToString
+            Dim leave As Func(Of String, List(Of String)) = Function(text) UI.MessagesDuring(Sub()
+                                                                                                 f.StartTime.Focus()
+                                                                                                 f.StartTime.Text = text
+                                                                                                 f.chkSchedule.Focus()
+                                                                                             End Sub)
+            Assert.Equal({"You must enter a valid time format. (Exp 5:30 PM)"}, leave("abc"))
+            Assert.Equal("abc", f.StartTime.Text)
+            Assert.StartsWith("You must enter a date and time that is greater than", leave("12:00 AM").Single)
         End Using
     End Sub
 

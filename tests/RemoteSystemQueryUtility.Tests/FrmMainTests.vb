@@ -466,14 +466,15 @@ Public Class FrmMainTests
         End Using
     End Sub
 
-    ''' <summary>The trial queries 10 systems: the 11th and later targets are not queried.</summary>
+    ''' <summary>The trial queries 10 systems: the 11th and later targets are not queried, and the run
+    ''' completes with the tenth.</summary>
     <Fact>
     Public Sub TrialStopsAfterTenTargets()
         Using f As frmMain = Opened(Enumerable.Range(0, 12).Select(Function(i) "n" & i & ".invalid").ToArray)
             f.txtHowManyAtOnce.Text = "20"
             Dim shown As List(Of String) = UI.MessagesDuring(Sub()
                                                                   Query(f)
-                                                                  UI.WaitFor(Function() Not IsDBNull(Target(f, 9)("TargetStatus")))
+                                                                  UI.WaitFor(Function() f.lblDeploymentProgress.Text = "Query Complete" AndAlso f.btnBack.Enabled)
                                                                   UI.Pump(300)
                                                               End Sub)
             Assert.Equal({"The trial version is limited to 10 systems"}, shown)
