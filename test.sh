@@ -8,4 +8,4 @@ stubs/hosts/setup.sh
 eval "$(stubs/ldap/start.sh)"
 trap stubs/ldap/stop.sh EXIT
 dotnet build All.slnx -nologo -v q
-xvfb-run -a dotnet test All.slnx --no-build -nologo -m:1
+xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" dotnet test All.slnx --no-build -nologo -m:1

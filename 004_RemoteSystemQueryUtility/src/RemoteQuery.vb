@@ -83,8 +83,10 @@ Public Class RemoteQuery
                 Try
                     m_frm.progOverall.Value += 1
                 Catch : End Try
+                SyncLock m_frm
                 dr("Status") = "An error occurred: The query thread did not complete within a " & Timeout & " minute time frame and was terminated."
                 row("TargetStatus") = "An error occurred: The query thread did not complete within a " & Timeout & " minute time frame and was terminated."
+                End SyncLock
             Catch ex As Exception
             End Try
             Try
@@ -118,11 +120,15 @@ Public Class RemoteQuery
 
         If dr Is Nothing Then
             'Set data row's initial values
+            ' The Results and Targets tables take one writer at a time: the query workers and
+            ' tmrQueue_Tick change them under the form's lock, the one WriteLine takes.
+            SyncLock m_frm
             dr = dsResults.Tables("Results").NewRow
             dr.BeginEdit()
             dr("Target Name") = row("TargetName")
             dr("Status") = "Querying"
             dr.EndEdit()
+            End SyncLock
             'Insert data row into the datatable
             m_frm.InsertIntoQueue(dr)
         End If
@@ -134,14 +140,18 @@ Public Class RemoteQuery
         m_frm.grdDeployProgress.Refresh()
 
         'Let's check the availability of the machine
+        SyncLock m_frm
         row.BeginEdit()
         row("TargetAction") = "Pinging"
         row.EndEdit()
+        End SyncLock
 
 
         Dim exHost As String
         Try
+            SyncLock m_frm
             row.BeginEdit()
+            End SyncLock
 
             ' IsAvailable sets exHost only when it returns False, so it is used only in the
             ' failure message.
@@ -150,7 +160,9 @@ Public Class RemoteQuery
                 Try
                     m_frm.progOverall.Value += 1
                 Catch : End Try
+                SyncLock m_frm
                 dr.BeginEdit()
+                End SyncLock
                 dr("Status") = "Unavailable: " & exHost
                 row("TargetStatus") = "Unavailable: " & exHost
                 If Not SubtractedAlready Then
@@ -161,17 +173,23 @@ Public Class RemoteQuery
                 ' this machine as timed out.
                 IsComplete = True
                 qt.isComplete = True
+                SyncLock m_frm
                 row.EndEdit()
                 dr.EndEdit()
+                End SyncLock
                 CompleteIfLastRow()
                 Exit Sub
             End If
+            SyncLock m_frm
             row.EndEdit()
+            End SyncLock
         Catch ex As Exception
+            SyncLock m_frm
             dr("Status") = ex.Message
             row("TargetStatus") = ex.Message
             row.EndEdit()
             dr.EndEdit()
+            End SyncLock
             If Not SubtractedAlready Then
                 m_frm.SetInstances(-1)
                 SubtractedAlready = True
@@ -182,6 +200,7 @@ Public Class RemoteQuery
             Exit Sub
         End Try
 
+        SyncLock m_frm
         Try
             row.BeginEdit()
             row("TargetAction") = "Querying"
@@ -192,6 +211,7 @@ Public Class RemoteQuery
             row("TargetAction") = "Querying"
             row("TargetStatus") = "In Progress..."
         End Try
+        End SyncLock
 
         'Let's connect to the machine
         Try
@@ -201,11 +221,14 @@ Public Class RemoteQuery
                 wmi = New WMIQuery(row("TargetName"), Nothing, Nothing)
             End If
         Catch ex As Exception
+            SyncLock m_frm
             dr("Status") = ex.Message
             row("TargetStatus") = ex.Message
+            End SyncLock
         End Try
  
         If Not wmi.IsConnected Then
+            SyncLock m_frm
             Try
                 m_frm.WriteLine(row("TargetName") & ",Connecting to WMI,Unable to connect: " & wmi.GetLastError)
             Catch ex As Exception
@@ -227,6 +250,7 @@ Public Class RemoteQuery
                 dr("Status") = ex.Message
                 row("TargetStatus") = ex.Message
             End Try
+            End SyncLock
 
             If Not SubtractedAlready Then
                 m_frm.SetInstances(-1)
@@ -248,8 +272,10 @@ Public Class RemoteQuery
 
         ' These edits stay open through every query section and are committed together after the
         ' text-file search.
+        SyncLock m_frm
         row.BeginEdit()
         dr.BeginEdit()
+        End SyncLock
 
         'Let's do the query here
         Try 'File System
@@ -601,10 +627,12 @@ Public Class RemoteQuery
         End If
 
         'Update data row
+        SyncLock m_frm
         dr("Status") = "Complete"
         row("TargetStatus") = "Complete"
         row.EndEdit()
         dr.EndEdit()
+        End SyncLock
 
         Try
             ' The progress value can exceed Maximum, which is the target row count, when several

@@ -181,7 +181,9 @@ Partial Public Class frmMain
         Catch ex As Exception
 
         End Try
+        SyncLock Me
         MyQueue.Enqueue(dr)
+        End SyncLock
 
     End Sub
 
@@ -193,7 +195,8 @@ Partial Public Class frmMain
         Dim drNew As DataRow
 
         ' Binding is suspended and load mode is on while rows are added in bulk, so the bound grid
-        ' does not refresh for every row.
+        ' does not refresh for every row. The query workers write the tables under the same lock.
+        SyncLock Me
         Me.BindingContext(dsResults, "Results").SuspendBinding()
         dsResults.Tables("Results").BeginLoadData()
         For Each drNew In MyQueue
@@ -210,6 +213,7 @@ Partial Public Class frmMain
         ' The queue is cleared only after the loop, because a queue cannot be changed while it is
         ' being enumerated.
         MyQueue.Clear()
+        End SyncLock
         IsEmptyingQueue = False
         tmrQueue.Start()
     End Sub
