@@ -243,6 +243,14 @@ Public Class MyCopyFileEx
         ' continue; other values would cancel or stop the copy or end the callbacks. Any
         ' exception is swallowed so a display failure never stops the copy.
         Try
+            ' Controls may only be changed on the thread that owns them, so a call from the
+            ' copy thread is posted to the progress bar's thread.
+            If _ProgressBar IsNot Nothing AndAlso _ProgressBar.InvokeRequired Then
+                _ProgressBar.BeginInvoke(New CopyProgressRoutine(AddressOf CopyProgress), totalFileSize, _
+                                         totalBytesTransferred, streamSize, streamBytesTransferred, _
+                                         dwStreamNumber, dwCallbackReason, hSourceFile, hDestinationFile, lpData)
+                Return 0
+            End If
             ' Reassigned on every callback, so the cell and progress bar may be changed
             ' between copies.
             _Cell.EditorControl = _ProgressBar
