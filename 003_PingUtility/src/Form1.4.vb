@@ -58,7 +58,7 @@ Partial Public Class Form1
                 If t.Index <> TabCon1.Tabs.Count - 1 Then t.Enabled = False
             Next
             ' A Thread object can be started only once. A second Start throws.
-            PingThread.Start()
+            If PingThread.ThreadState = Threading.ThreadState.Unstarted Then PingThread.Start()
         ElseIf btnNext.Text = "Finished" Then
             Me.Close()
         End If
@@ -114,7 +114,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ImportFromAD(ByVal LDAPPath As String, ByVal OverwriteExisting As Boolean, Optional ByVal UserName As String = "", Optional ByVal Password As String = "")
 
-        Dim deRoot As System.DirectoryServices.DirectoryEntry
+        Dim deRoot As System.DirectoryServices.DirectoryEntry = Nothing
         Dim lngCount As Integer
 
 
@@ -139,7 +139,7 @@ Partial Public Class Form1
             lngCount = 0
 
             'use the directory searcher for queries
-            Dim deSearch As New DirectorySearcher(deRoot)
+            Using deSearch As New DirectorySearcher(deRoot)
 
             'so that we get everything we can
             deSearch.PageSize = 1000
@@ -154,13 +154,16 @@ Partial Public Class Form1
             ' disabled to prevent a second import starting inside this one.
             btnImport.Enabled = False
             'looping through the results
-            For Each result As System.DirectoryServices.SearchResult In deSearch.FindAll
+            Using results As SearchResultCollection = deSearch.FindAll
+            For Each result As System.DirectoryServices.SearchResult In results
                 Application.DoEvents()
                 Dim dntarget As DataRow = dsPing.Tables("Targets").NewRow
                 dntarget.Item("TargetName") = result.Properties("name")(0)
                 dsPing.Tables("Targets").Rows.Add(dntarget)
                 lngCount = lngCount + 1
             Next
+            End Using
+            End Using
             btnImport.Enabled = True
 
             ' The result count is unknown until enumeration ends, so the bar jumps straight from 0
@@ -174,6 +177,9 @@ Partial Public Class Form1
             ' Rows added before an error stay in the table.
             btnImport.Enabled = True
             MsgBox("An error occurred: " & exp.Message)
+            progImport.Text = "Import failed"
+        Finally
+            If deRoot IsNot Nothing Then deRoot.Dispose()
         End Try
     End Sub
 
@@ -322,7 +328,7 @@ Partial Public Class Form1
 
                 If bolResolved Then Continue For
 
-                Dim p As New System.Net.NetworkInformation.Ping
+                Using p As New System.Net.NetworkInformation.Ping
                 ' "Unable to Resolve" is also the marker tested below, so both strings must stay
                 ' identical.
                 Dim hostname As String = "Unable to Resolve"
@@ -336,7 +342,11 @@ Partial Public Class Form1
                     ' name is kept and the address stays "Unknown".
                     ipaddress = dnsEntry.AddressList(0).ToString
                 Catch exp As Exception
-
+                    Dim addr As System.Net.IPAddress = Nothing
+                    If System.Net.IPAddress.TryParse(TargetName.Trim, addr) Then
+                        hostname = TargetName.Trim
+                        ipaddress = addr.ToString
+                    End If
                 End Try
 
                 TargetRow("TargetHostName") = hostname
@@ -381,6 +391,7 @@ Partial Public Class Form1
 
                 grdDeployProgress.Update()
                 grdDeployProgress.Refresh()
+                End Using
 
             Catch exp As Exception
                 TargetRow("TargetAction") = "Complete"
@@ -476,7 +487,7 @@ Partial Public Class Form1
     End Sub
     Private Sub btnBeginDeployment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBeginDeployment.Click
 
-        PingThread.Start()
+        If PingThread.ThreadState = Threading.ThreadState.Unstarted Then PingThread.Start()
 
     End Sub
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

@@ -11,6 +11,7 @@ Imports Novell.Directory.Ldap
 Namespace System.DirectoryServices
 
     Public Class DirectorySearcher
+        Implements IDisposable
 
         Private Const DefaultFilter As String = "(objectClass=*)"
         Private _root As DirectoryEntry
@@ -139,6 +140,10 @@ Namespace System.DirectoryServices
             Return f.Substring(start, pos - start)
         End Function
 
+        ''' <summary>Bound connections are shared (Ldap.Connect), so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
         Private Shared Sub Expect(ByVal f As String, ByRef pos As Integer, ByVal c As Char)
             If pos >= f.Length OrElse f(pos) <> c Then Throw Invalid(f)
             pos += 1
@@ -147,7 +152,7 @@ Namespace System.DirectoryServices
     End Class
 
     Public Class SearchResultCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly _results As List(Of SearchResult)
 
@@ -164,6 +169,10 @@ Namespace System.DirectoryServices
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _results.GetEnumerator()
         End Function
+
+        ''' <summary>The results are read whole at FindAll, so there is nothing to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
     End Class
 

@@ -196,6 +196,7 @@ Public Class DirectoryTests
             Assert.Equal({"An error occurred: Invalid Credentials", "An error occurred: Invalid Credentials"}, shown)
             Assert.Empty(Targets(f))
             Assert.True(f.btnImport.Enabled)
+            Assert.Equal("Import failed", f.progImport.Text)
         End Using
     End Sub
 

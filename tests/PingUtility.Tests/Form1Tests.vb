@@ -162,6 +162,8 @@ Public Class Form1Tests
             AddTargets(f, "localhost")
             ToLastTab(f)
             f.btnPauseResume.PerformClick()
+            ' Begin Pinging, then Ping while that run is held: the one run goes on.
+            f.btnBeginDeployment.PerformClick()
             f.btnNext.PerformClick()
             UI.Pump(300)
             f.btnPauseResume.PerformClick()
