@@ -18,6 +18,9 @@ Public Class frmConnectTo
             dsTest2 = New System.DirectoryServices.DirectoryEntry
             'Populate LDAP path text box
             Me.txtLDAPPath.Text = dsTest.SearchRoot.Path
+            dsTest2.Dispose()
+            dsTest.SearchRoot.Dispose()
+            dsTest.Dispose()
         Catch ex As Exception
 
         End Try
@@ -37,7 +40,7 @@ Public Class frmConnectTo
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOK.Click
         'Connect to LDAP Path if is selected
         If UltraOptionSet1.CheckedIndex = 0 Then
-            LDAPPath = "LDAP://" & txtDomainName.Text
+            If txtDomainName.Text = "" Then LDAPPath = "" Else LDAPPath = "LDAP://" & txtDomainName.Text
         Else
             LDAPPath = txtLDAPPath.Text
         End If
@@ -51,8 +54,8 @@ Public Class frmConnectTo
     End Sub
 
     Private Sub txtDomainName_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDomainName.Leave
-        'Test that entry contains at least two words
-        If txtDomainName.Text <> "" Or InStr(txtDomainName.Text, ".") > 0 Then
+        'A name without a dot is looked up for its fully qualified name
+        If txtDomainName.Text <> "" And InStr(txtDomainName.Text, ".") <= 0 Then
             Dim myEntry As IPHostEntry
             Try
                 ' A short name like "corp" becomes the dotted host name DNS returns, e.g.
@@ -72,8 +75,13 @@ Public Class frmConnectTo
                 txtDomainName.Select()
             End Try
         Else
-            ' Reached only when the box is empty, since any non-empty text takes the branch above.
-            If Dns.GetHostByName(txtDomainName.Text) Is Nothing Then
+            ' An empty box, or a dotted name that does not resolve, gets the warning.
+            Dim hostEntry As IPHostEntry = Nothing
+            Try
+                If txtDomainName.Text <> "" Then hostEntry = Dns.GetHostByName(txtDomainName.Text)
+            Catch ex As Exception
+            End Try
+            If hostEntry Is Nothing Then
                 MsgBox("Unable to access to the specified Domain. Check your entry or your DNS settings")
                 txtDomainName.Select()
             End If
