@@ -1002,6 +1002,9 @@ Namespace ROOT.CIMV2
 		Public ReadOnly Property PowerManagementCapabilities() As PowerManagementCapabilitiesValues()
 			Get
     			    Dim arrObjs As Array = CType(curObj("PowerManagementCapabilities"), Array)
+    			    If arrObjs Is Nothing Then
+    			        Return Nothing
+    			    End If
     			    Dim counter As Integer
         			Dim arrEnums(arrObjs.Length - 1) as PowerManagementCapabilitiesValues
         			counter = 0
@@ -2230,7 +2233,7 @@ Namespace ROOT.CIMV2
 				' wrappers. Its element type must accept both, for example Object().
 				objCollection.CopyTo(array, index)
 				Dim i as Integer
-				For i=0 to array.Length - 1
+				For i=index to index + objCollection.Count - 1
 					array.SetValue(new ComputerSystem(CType(array.GetValue(i), ManagementObject)), i)
 				Next i
 			End Sub
