@@ -424,13 +424,13 @@ Namespace ROOT.DEFAULT
             End Property
             
             ''' <summary>
-            ''' After the raw copy each slot is replaced by a StdRegProv wrapper, so the array ends
-            ''' up holding wrappers rather than ManagementObject items.
+            ''' After the raw copy each copied slot is replaced by a StdRegProv wrapper, so the array
+            ''' ends up holding wrappers rather than ManagementObject items.
             ''' </summary>
             Public Overridable Sub CopyTo(ByVal array As System.Array, ByVal index As Integer) Implements ICollection.CopyTo
                 privColObj.CopyTo(array, index)
                 Dim I As Integer
-                For I = 0 To array.Length - 1
+                For I = index To index + privColObj.Count - 1
                     array.SetValue(New StdRegProv(CType(array.GetValue(I), ManagementObject)), I)
                 Next
             End Sub
