@@ -20,7 +20,7 @@ Public Class frmConnectTo
         ' Index 0 is the "Domain" item and index 1 the "LDAP" item; reordering the option set
         ' items breaks this test and the one in UltraOptionSet1_ValueChanged.
         If UltraOptionSet1.CheckedIndex = 0 Then ' "Fully Qualified Domain Name"
-            LDAPPath = "LDAP://" & ddDomainNames.Text
+            If ddDomainNames.Text = "" Then LDAPPath = "" Else LDAPPath = "LDAP://" & ddDomainNames.Text
         Else ' "LDAP Path"
             LDAPPath = txtLDAPPath.Text
         End If
@@ -32,7 +32,7 @@ Public Class frmConnectTo
     End Sub
 
     Private Sub ddDomainNames_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddDomainNames.Leave
-        If ddDomainNames.Text <> "" Or InStr(ddDomainNames.Text, ".") > 0 Then
+        If ddDomainNames.Text <> "" And InStr(ddDomainNames.Text, ".") <= 0 Then
             Try
                 Dim domainName As String
                 ' A name that does not resolve throws and shows the FQDN prompt; a resolved name
@@ -48,7 +48,12 @@ Public Class frmConnectTo
                 ddDomainNames.Select()
             End Try
         Else
-            If Dns.GetHostEntry(ddDomainNames.Text) Is Nothing Then
+            Dim hostEntry As IPHostEntry = Nothing
+            Try
+                If ddDomainNames.Text <> "" Then hostEntry = Dns.GetHostEntry(ddDomainNames.Text)
+            Catch ex As Exception
+            End Try
+            If hostEntry Is Nothing Then
                 MsgBox("Unable to access to the specified Domain. Check your entry or your DNS settings")
                 ddDomainNames.Select()
 

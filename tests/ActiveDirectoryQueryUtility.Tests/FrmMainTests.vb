@@ -154,7 +154,8 @@ Public Class FrmMainTests
     End Sub
 
     ''' <summary>The domain's name typed into Connect To's domain box resolves (stubs/ldap/start.sh has it
-    ''' in /etc/hosts), so leaving the box asks for nothing; a wrong password leaves an empty tree.</summary>
+    ''' in /etc/hosts), so leaving the box asks for nothing; a wrong password leaves an empty tree.
+    ''' An empty box is warned of and connects nowhere.</summary>
     <Fact>
     Public Sub A3_ConnectToByTheDomainsNameTypedIntoTheDomainBox()
         Using f As frmMain = Opened()
@@ -176,6 +177,17 @@ Public Class FrmMainTests
                 Assert.Equal("example.com", typed)
                 Assert.Equal(If(password = "wrong", 0, 6), root.Nodes.Count)
             Next
+            ' An empty box is warned of when left, and OK then cancels: the tree stays.
+            UI.OnDialog(Of Remote_System_Query_Utility.frmConnectTo)(
+                Sub(c)
+                    Dim domain As Control = CType(Field(c, "ddDomainNames"), Control)
+                    domain.Focus()
+                    domain.Text = ""
+                    CType(Field(c, "txtUserName"), Control).Focus()
+                    CType(Field(c, "btnOK"), Button).PerformClick()
+                End Sub)
+            Assert.Equal({"Unable to access to the specified Domain. Check your entry or your DNS settings"}, MessagesDuring(Sub() Menu(f.treeAD, root, "Connect To...")))
+            Assert.Equal(6, root.Nodes.Count)
         End Using
     End Sub
 
