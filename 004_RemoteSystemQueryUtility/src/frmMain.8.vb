@@ -270,9 +270,11 @@ Partial Public Class frmMain
         progImport.Visible = True
         progImport.Text = "Importing"
 
+        Dim MyDirectoryEntry As DirectoryEntry = Nothing
+        Dim MyDirectorySearcher As DirectorySearcher = Nothing
+
         Try
 
-            Dim MyDirectoryEntry As DirectoryEntry
             ' Explicit credentials are used only when a user name was given. Otherwise the
             ' directory is bound as the current user.
             If UserName.Length > 0 Then
@@ -283,7 +285,7 @@ Partial Public Class frmMain
 
             Dim Counter As Integer = 0
 
-            Dim MyDirectorySearcher As New DirectorySearcher(MyDirectoryEntry)
+            MyDirectorySearcher = New DirectorySearcher(MyDirectoryEntry)
             ' A nonzero page size makes the searcher page through results, so the whole set of
             ' computer objects is returned rather than only the first server-limited batch.
             MyDirectorySearcher.PageSize = 1000
@@ -296,7 +298,8 @@ Partial Public Class frmMain
             ' An import only runs while the target list holds fewer than 10 rows, and this loop
             ' adds at most 10 names. The search still walks every result after the cap is reached.
             If dsRemoteInstall.Tables("Targets").Rows.Count < 10 Then
-                For Each result As SearchResult In MyDirectorySearcher.FindAll
+                Using SearchResults As SearchResultCollection = MyDirectorySearcher.FindAll
+                For Each result As SearchResult In SearchResults
                     ' Keeps the form painting while a large result set is walked on the UI thread.
                     Application.DoEvents()
                     If Counter < 10 Then
@@ -309,6 +312,7 @@ Partial Public Class frmMain
                     End If
 
                 Next
+                End Using
             End If
 
             btnImport.Enabled = True
@@ -319,7 +323,11 @@ Partial Public Class frmMain
             MyDirectoryEntry.Dispose()
         Catch ex As Exception
             MsgBox("An error occurred while importing systems from Active Directory: " & ex.Message)
-
+            btnImport.Enabled = True
+            progImport.Text = "Import failed"
+        Finally
+            If MyDirectorySearcher IsNot Nothing Then MyDirectorySearcher.Dispose()
+            If MyDirectoryEntry IsNot Nothing Then MyDirectoryEntry.Dispose()
         End Try
     End Sub
 
@@ -597,9 +605,11 @@ Partial Public Class frmMain
         ' Start the process with the info we specified.
         result = Process.Start(startInfo)
         result.WaitForExit()
+        Dim exitCode As Integer = result.ExitCode
+        result.Dispose()
 
         ' Only exit code 0 counts as reachable.
-        If result.ExitCode = 0 Then
+        If exitCode = 0 Then
             Return True
         Else
             Return False
