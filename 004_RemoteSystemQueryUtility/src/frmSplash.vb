@@ -38,7 +38,7 @@ Public Class frmSplash
         Dim flippedImage As New Bitmap(img1.Width, img1.Height)
 
         Dim gr As Graphics = Graphics.FromImage(flippedImage)
-        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel)
+        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img1.Height, GraphicsUnit.Pixel)
 
         ' Row four drops img2's own alpha, and the last row sets every pixel's alpha to 1 -
         ' m_Alpha1. So img2 is laid over img1 at one uniform opacity. At m_Alpha1 = 0.6, img2
@@ -51,9 +51,15 @@ Public Class frmSplash
                      New Single() {0, 0, 0, 1 - m_Alpha1, 1}})
 
         ia.SetColorMatrix(cm)
-        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel, ia)
+        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img2.Width, img2.Height, GraphicsUnit.Pixel, ia)
+        gr.Dispose()
+        ia.Dispose()
+        img1.Dispose()
+        img2.Dispose()
 
+        Dim oldImage As Image = picResult.Image
         picResult.Image = flippedImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         picResult.Refresh()
 
         ' With steps of 0.2 every 25 ms, a full fade takes about five ticks. The timer stops once
@@ -93,7 +99,7 @@ Public Class frmSplash
         Dim flippedImage As New Bitmap(img1.Width, img1.Height)
 
         Dim gr As Graphics = Graphics.FromImage(flippedImage)
-        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel)
+        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img1.Height, GraphicsUnit.Pixel)
 
         Dim cm As New Imaging.ColorMatrix(New Single()() _
                     {New Single() {1, 0, 0, 0, 0}, _
@@ -103,9 +109,15 @@ Public Class frmSplash
                      New Single() {0, 0, 0, 1 - m_Alpha2, 1}})
 
         ia.SetColorMatrix(cm)
-        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel, ia)
+        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img2.Width, img2.Height, GraphicsUnit.Pixel, ia)
+        gr.Dispose()
+        ia.Dispose()
+        img1.Dispose()
+        img2.Dispose()
 
+        Dim oldImage As Image = picResult2.Image
         picResult2.Image = flippedImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         picResult2.Refresh()
 
         m_Alpha2 += m_DAlpha2
@@ -141,7 +153,7 @@ Public Class frmSplash
         Dim flippedImage As New Bitmap(img1.Width, img1.Height)
 
         Dim gr As Graphics = Graphics.FromImage(flippedImage)
-        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel)
+        gr.DrawImage(img1, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img1.Height, GraphicsUnit.Pixel)
 
         Dim cm As New Imaging.ColorMatrix(New Single()() _
                     {New Single() {1, 0, 0, 0, 0}, _
@@ -151,9 +163,15 @@ Public Class frmSplash
                      New Single() {0, 0, 0, 1 - m_Alpha3, 1}})
 
         ia.SetColorMatrix(cm)
-        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img1.Width, img2.Width, GraphicsUnit.Pixel, ia)
+        gr.DrawImage(img2, Rectangle.Round(img1.GetBounds(GraphicsUnit.Pixel)), 0, 0, img2.Width, img2.Height, GraphicsUnit.Pixel, ia)
+        gr.Dispose()
+        ia.Dispose()
+        img1.Dispose()
+        img2.Dispose()
 
+        Dim oldImage As Image = picResult3.Image
         picResult3.Image = flippedImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         picResult3.Refresh()
 
         m_Alpha3 += m_DAlpha3
