@@ -373,9 +373,9 @@ Partial Public Class frmMain
         progImport.Maximum = 100
         progImport.Visible = True
         progImport.Text = "Importing"
+        Dim myDirectoryEntry As DirectoryEntry = Nothing
+        Dim mySearcher As DirectorySearcher = Nothing
         Try
-            Dim myDirectoryEntry As DirectoryEntry
-
 
             ' Explicit credentials are used only when a user name is given; otherwise the entry
             ' binds as the current user.
@@ -385,7 +385,7 @@ Partial Public Class frmMain
                 myDirectoryEntry = New DirectoryEntry(LDAPPath)
             End If
             Dim Counter As Integer = 0
-            Dim mySearcher As New DirectorySearcher(myDirectoryEntry)
+            mySearcher = New DirectorySearcher(myDirectoryEntry)
 
             'Set page size
             mySearcher.PageSize = 1000
@@ -408,7 +408,8 @@ Partial Public Class frmMain
             Dim TargetFromAD As SearchResult
             Dim TargetRow As DataRow
 
-            For Each TargetFromAD In mySearcher.FindAll
+            Using SearchResults As SearchResultCollection = mySearcher.FindAll
+            For Each TargetFromAD In SearchResults
                 ' The search runs on the UI thread; this keeps the form responsive while results
                 ' are read.
                 Application.DoEvents()
@@ -424,6 +425,7 @@ Partial Public Class frmMain
                 End If
 
             Next
+            End Using
 
             btnImport.Enabled = True
             progImport.Value = 100
@@ -434,8 +436,11 @@ Partial Public Class frmMain
 
         Catch ex As System.Exception
             MsgBox("An error occurred: " & ex.Message)
-
-
+            btnImport.Enabled = True
+            progImport.Text = "Import failed"
+        Finally
+            If mySearcher IsNot Nothing Then mySearcher.Dispose()
+            If myDirectoryEntry IsNot Nothing Then myDirectoryEntry.Dispose()
         End Try
 
     End Sub
@@ -775,7 +780,9 @@ Partial Public Class frmMain
         pingProcess = Process.Start(processStartInfo)
         ' This blocks the calling thread until ping exits.
         pingProcess.WaitForExit()
-        If pingProcess.ExitCode = 0 Then
+        Dim exitCode As Integer = pingProcess.ExitCode
+        pingProcess.Dispose()
+        If exitCode = 0 Then
             Return True
         Else
             Return False

@@ -240,6 +240,34 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub I4_D1_AFailedDirectoryImportLeavesImportUsable()
+        Using f As frmMain = Opened()
+            Do While Tab(f) < 2 ' Target Systems
+                f.btnNext.PerformClick()
+            Loop
+            UI.OnDialog(Of dlgImport)(Sub(d)
+                                          d.radImportType.CheckedIndex = 1
+                                          UI.OnForm(Function(x) TypeOf x Is frmADExplorer AndAlso UI.Ready(x),
+                                                    Sub(x)
+                                                        Dim ad As frmADExplorer = CType(x, frmADExplorer)
+                                                        UI.OnDialog(Of frmConnectTo)(Sub(c)
+                                                                                        c.txtUserName.Text = "aable"
+                                                                                        c.txtPassword.Text = "wrong"
+                                                                                        c.btnOK.PerformClick()
+                                                                                    End Sub)
+                                                        UI.Menu(ad.treeAD, ad.treeAD.GetNodeByKey("Root"), "Connect To...")
+                                                        ad.btnOK.PerformClick()
+                                                    End Sub)
+                                          d.btnBrowse.PerformClick()
+                                          d.btnOK.PerformClick()
+                                      End Sub)
+            Assert.Equal("An error occurred: Invalid Credentials", UI.MessagesDuring(Sub() f.btnImport.PerformClick()).Last)
+            Assert.True(f.btnImport.Enabled)
+            Assert.Equal("Import failed", f.progImport.Text)
+        End Using
+    End Sub
+
     Private Shared Function AllNodes(ByVal nodes As TreeNodeCollection) As IEnumerable(Of Infragistics.Win.UltraWinTree.UltraTreeNode)
         Return nodes.Cast(Of Infragistics.Win.UltraWinTree.UltraTreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
