@@ -50,7 +50,7 @@ Public Class frmADExplorer
 #Region "Form Loading"
 
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmADExplorer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim d As System.DirectoryServices.ActiveDirectory.Domain = Nothing
             If StartingPath <> "" Then
@@ -105,7 +105,7 @@ Public Class frmADExplorer
 
     End Sub
     ''' <summary>
-    ''' Set by AddNode while the tree loads and read in Form1_Load to select the starting object.
+    ''' Set by AddNode while the tree loads and read in frmADExplorer_Load to select the starting object.
     ''' </summary>
     Private ParentActiveNode As Infragistics.Win.UltraWinTree.UltraTreeNode = Nothing
     Private NodeToActivate As Infragistics.Win.UltraWinTree.UltraTreeNode = Nothing

@@ -39,7 +39,7 @@ Public Class frmADExplorer
         Me._LimitChildrenTo = LimitChildrenTo
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmADExplorer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim sr1 As New DirectorySearcher
             Dim rootNode As Infragistics.Win.UltraWinTree.UltraTreeNode = Me.treeAD.GetNodeByKey("Root")
