@@ -432,8 +432,6 @@ Partial Public Class frmMain
 
             progImport.Text = Counter & " Imported"
 
-            myDirectoryEntry.Dispose()
-
         Catch ex As System.Exception
             MsgBox("An error occurred: " & ex.Message)
             btnImport.Enabled = True

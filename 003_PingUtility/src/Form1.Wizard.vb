@@ -171,8 +171,6 @@ Partial Public Class Form1
             progImport.Value = 100
             progImport.Text = lngCount & " Imported"
 
-            deRoot.Dispose()
-
         Catch exp As Exception
             ' Rows added before an error stay in the table.
             btnImport.Enabled = True

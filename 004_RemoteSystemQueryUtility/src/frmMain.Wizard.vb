@@ -320,7 +320,6 @@ Partial Public Class frmMain
             progImport.Value = 100
             progImport.Text = Counter & " Imported"
 
-            MyDirectoryEntry.Dispose()
         Catch ex As Exception
             MsgBox("An error occurred while importing systems from Active Directory: " & ex.Message)
             btnImport.Enabled = True
