@@ -85,11 +85,16 @@ Public Class frmADExplorer
 
 
                 ' Activating the ancestor fires BeforeActivate, which loads its children, and
-                ' AddNode sets NodeToActivate when the exact StartingPath appears.
+                ' AddNode sets NodeToActivate when the exact StartingPath appears. The walk stops
+                ' when a load finds no deeper ancestor, as when the object is gone.
                 If Not ParentActiveNode Is Nothing Then
-                    While NodeToActivate Is Nothing
+                    Dim lastParent As Infragistics.Win.UltraWinTree.UltraTreeNode = Nothing
+                    While NodeToActivate Is Nothing AndAlso ParentActiveNode IsNot lastParent
+                        lastParent = ParentActiveNode
                         Me.treeAD.ActiveNode = ParentActiveNode
                     End While
+                    ' The nearest ancestor still there is selected in place of an object that is gone.
+                    If NodeToActivate Is Nothing Then NodeToActivate = ParentActiveNode
                 End If
                 ' If no node matched, the inner Try swallows the error and the tree is left with
                 ' no selection.
@@ -162,6 +167,8 @@ Public Class frmADExplorer
                     AddNode(child, ParentNode)
                     CurrentItem += 1
                 Else
+                    ' When the count limit is reached, the loop ends without prompting.
+                    If _LimitChildrenTo <> -1 AndAlso CurrentItem > _LimitChildrenTo Then Exit For
                     ' Button2 is the default, so pressing Enter stops with the results so far.
                     If MessageBox.Show("The enumeration of objects is taking longer than expected" & ControlChars.Lf & ControlChars.Cr & ControlChars.Lf & ControlChars.Cr & "Would you like to continue the process or stop with the current results?", "Continue Process", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
                         Exit For
@@ -223,7 +230,7 @@ Public Class frmADExplorer
         End If
         If ADP.ADPath = StartingPath Then
             NodeToActivate = newNode
-        ElseIf StartingPath.Contains(partOfStartingPath) Then
+        ElseIf partOfStartingPath <> "" AndAlso StartingPath.Contains(partOfStartingPath) Then
             ParentActiveNode = newNode
         End If
 

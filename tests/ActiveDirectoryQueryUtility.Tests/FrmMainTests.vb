@@ -214,6 +214,15 @@ Public Class FrmMainTests
             f.btnBrowse.PerformClick()
             Assert.Equal("Sales", active)
             Assert.Equal(sales, f.ddLookIn.Value)
+            ' A location chosen before and gone from Sales since opens the tree at Sales, and OK takes it.
+            f.ddLookIn.SelectedItem = f.ddLookIn.Items.Add(sales.Replace("OU=Sales", "OU=Gone,OU=Sales"), "Gone")
+            UI.OnDialog(Of frmADExplorer)(Sub(x)
+                                             active = x.treeAD.ActiveNode?.Text
+                                             x.btnOK.PerformClick()
+                                         End Sub)
+            f.btnBrowse.PerformClick()
+            Assert.Equal("Sales", active)
+            Assert.Equal(sales, f.ddLookIn.Value)
         End Using
     End Sub
 
