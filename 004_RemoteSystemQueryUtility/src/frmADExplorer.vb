@@ -99,6 +99,8 @@ Public Class frmADExplorer
                     AddNode(child, ParentNode)
                     cnt += 1
                 Else
+                    ' When the count limit is reached, the loop ends without prompting.
+                    If _LimitChildrenTo <> -1 AndAlso cnt > _LimitChildrenTo Then Exit For
                     If MessageBox.Show("The enumeration of objects is taking longer than expected" & vbLf & vbCr & vbLf & vbCr & "Would you like to continue the process or stop with the current results?" _
                             , "Continue Process", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
                         Exit For
