@@ -361,8 +361,9 @@ Partial Public Class Form1
                     Continue For
                 End If
 
-                ' Only a Success or a status other than TimedOut ends this loop. A timeout sends
-                ' the same request again with the same timeout and buffer.
+                ' A Success or a status other than TimedOut ends this loop. A timeout sends the
+                ' same request again with the same timeout and buffer, up to four sends in all.
+                Dim timeouts As Integer = 0
                 Do
 
                     ' The host name is passed, not the resolved address, so Ping resolves it
@@ -375,7 +376,13 @@ Partial Public Class Form1
                             TargetRow("TargetStatus") = "Responded in " & time & " ms"
                             Exit Do
                         Case System.Net.NetworkInformation.IPStatus.TimedOut
-                            'try again
+                            'try again, or after the fourth timeout show it as the start page names it
+                            timeouts += 1
+                            If timeouts = 4 Then
+                                TargetRow("TargetAction") = "Complete"
+                                TargetRow("TargetStatus") = "Request Timed Out"
+                                Exit Do
+                            End If
                         Case Else
                             TargetRow("TargetAction") = "Complete"
                             ' The status enum name is split into words. For example,

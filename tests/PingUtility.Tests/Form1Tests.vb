@@ -117,8 +117,11 @@ Public Class Form1Tests
     Public Sub P4_P6_PingReportsEachTargetAndExportsTheGrid()
         Dim xls As String = Path.Combine(Path.GetTempPath, "ping-export-" & Guid.NewGuid.ToString("N") & ".xls")
         Using f As Form1 = UI.Shown(New Form1)
+            ' 203.0.113.5 (a documentation address) gets no echo reply here: each send times out.
             AddTargets(f, "localhost", "nosuchhost.invalid")
             f.dsPing.Tables("Targets").Rows.Add(f.dsPing.Tables("Targets").NewRow)
+            AddTargets(f, "203.0.113.5")
+            f.txtTimeOut.Text = CStr(f.txtTimeOut.MinValue)
             ToLastTab(f)
             f.btnNext.PerformClick()
             UI.WaitFor(Function() f.btnNext.Text = "Finished")
@@ -129,8 +132,9 @@ Public Class Form1Tests
             Assert.Equal("Host not Found", CStr(rows(1)("TargetStatus")))
             Assert.Equal("Complete", CStr(rows(1)("TargetAction")))
             Assert.Equal("Complete", CStr(rows(2)("TargetAction")))
+            Assert.Equal("Request Timed Out", CStr(rows(3)("TargetStatus")))
             Assert.Equal("Complete", f.lblDeploymentProgress.Text)
-            Assert.Equal(3, f.progOverall.Value)
+            Assert.Equal(4, f.progOverall.Value)
 
             UI.OnFileDialog(xls)
             UI.Click(f.UltraLabel45)
