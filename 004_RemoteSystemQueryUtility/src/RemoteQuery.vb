@@ -369,7 +369,7 @@ Public Class RemoteQuery
                                 dr.Item(Win32Object.Computer.ToString & " - " & compRow.Cells("ItemName").Value) = _
                                     ProperlyFormatted(computersys.LateBoundObject(CStr(compRow.Cells("ItemPropertyName").Value)))
                             Catch ex As Exception
-                                MsgBox(ex.Message)
+                                m_frm.WriteLine(row("TargetName") & ",ERROR," & ex.Message)
                                 dr.Item(Win32Object.Computer.ToString & " - " & compRow.Cells("ItemName").Value) = "<NO DATA>"
                             End Try
                         End If
