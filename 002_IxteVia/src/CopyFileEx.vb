@@ -46,6 +46,8 @@ Public Class CopyFileEx
     Public mWriteStream As System.IO.FileStream
     Dim mBufferSize As Integer
     Dim IsCancelled As Boolean = False
+    ' The first read or write error of the running copy, which then ends as Failed.
+    Dim mError As Exception
 
     Dim mFinished As New Threading.ManualResetEvent(False)
     Dim mWriteWait As New Threading.AutoResetEvent(True)
@@ -104,6 +106,8 @@ Public Class CopyFileEx
                 ReDim mReadBuffer(mBufferSize)
                 ReDim mWriteBuffer(mBufferSize)
                 mReadSoFar = 0
+                IsCancelled = False
+                mError = Nothing
                 Array.Clear(mReadBuffer, 0, UBound(mReadBuffer))
                 Array.Clear(mWriteBuffer, 0, UBound(mWriteBuffer))
                 mFinished.Reset()
@@ -124,6 +128,7 @@ Public Class CopyFileEx
                 ' The last read may finish before its write does. Waiting on the gate holds
                 ' the streams open until that write has released it.
                 mWriteWait.WaitOne()
+                If mError IsNot Nothing AndAlso Not IsCancelled Then Return CopyFileResults.Failed
 
             Catch ex As Exception
                 Return CopyFileResults.Failed
@@ -134,6 +139,8 @@ Public Class CopyFileEx
                 Catch ex As Exception
 
                 End Try
+                ' The gate is opened again, so a CancelCopy after the copy does not wait for it.
+                mWriteWait.Set()
             End Try
 
             If Not IsCancelled Then
@@ -160,8 +167,8 @@ Public Class CopyFileEx
         Catch ex As Exception
 
         End Try
-        mFinished.Close()
-        mWriteWait.Close()
+        ' The gate is handed back, so the running CopyFile can pass it and later copies can use it.
+        mWriteWait.Set()
     End Sub
 
     Protected Overridable Sub onProgress(ByVal e As ProgressEventArgs)
@@ -175,11 +182,13 @@ Public Class CopyFileEx
         Try
             numRead = thisStream.EndRead(ar)
         Catch ex As Exception
-            'eat it for now.. just meaning its recked... if not, its already thrown.
+            ' numRead stays 0, so the copy ends here as failed.
+            mError = ex
         End Try
 
 
         If numRead > 0 Then
+            Dim writing As Boolean = False
             Try
                 mReadSoFar += numRead
                 ' Progress counts bytes read, not written. It is raised on a thread-pool
@@ -190,10 +199,15 @@ Public Class CopyFileEx
                 mWriteWait.WaitOne()
                 mReadBuffer.CopyTo(mWriteBuffer, 0)
                 mWriteStream.BeginWrite(mWriteBuffer, 0, numRead, AddressOf WriteCallBack, mWriteStream)
+                writing = True
                 '-- Finally start another read operation
                 thisStream.BeginRead(mReadBuffer, 0, mBufferSize, AddressOf ReadCallBack, thisStream)
             Catch ex As Exception
-                'eat it for now
+                ' No read is left running to end the copy, so it ends here as failed. A write that
+                ' did not start hands the gate back itself.
+                mError = ex
+                If Not writing Then mWriteWait.Set()
+                mFinished.Set()
             End Try
         Else
             mFinished.Set()
@@ -204,7 +218,7 @@ Public Class CopyFileEx
         Try
             CType(ar.AsyncState, IO.FileStream).EndWrite(ar)
         Catch ex As Exception
-
+            mError = ex
         End Try
         Try
             mWriteWait.Set()

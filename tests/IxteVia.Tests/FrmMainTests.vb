@@ -580,7 +580,8 @@ Public Class FrmMainTests
         End Using
     End Sub
 
-    ''' <summary>Overwrite replaces an existing file with a whole copy, also over several buffers.</summary>
+    ''' <summary>Overwrite replaces an existing file with a whole copy, also over several buffers, and
+    ''' also after a cancel.</summary>
     <Fact>
     Public Sub CopyFileExOverwritesWithAWholeCopy()
         Dim src As String = Path.Combine(Work, "src.bin")
@@ -589,7 +590,12 @@ Public Class FrmMainTests
         Call New Random(7).NextBytes(data)
         File.WriteAllBytes(src, data)
         File.WriteAllText(dest, "old")
-        Assert.Equal(CopyFileResults.Success, New CopyFileEx().CopyFile(src, dest, True, 0))
+        Dim copier As New CopyFileEx()
+        Assert.Equal(CopyFileResults.Success, copier.CopyFile(src, dest, True, 0))
+        Assert.Equal(data, File.ReadAllBytes(dest))
+        ' A cancel that comes when the copy has ended leaves the copier usable.
+        copier.CancelCopy()
+        Assert.Equal(CopyFileResults.Success, copier.CopyFile(src, dest, True, 0))
         Assert.Equal(data, File.ReadAllBytes(dest))
     End Sub
 
