@@ -344,7 +344,9 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub I8_ScheduledDeployCountsDownCancelsAndStartsNow()
+        ' Half a minute into the minute, so the time box's whole minutes stay 89 to 90 away.
         Dim at As DateTime = Now.AddMinutes(90)
+        at = at.AddSeconds(30 - at.Second)
         Using f As frmMain = Opened("nosuchhost.invalid")
             f.chkSchedule.Checked = True
             f.calScheduleDate.Value = at.Date.ToString
