@@ -191,6 +191,17 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    ''' <summary>Look In's Browse: the explorer's active node as it opens, before the given button closes it.</summary>
+    Private Shared Function ActiveWhenBrowsing(ByVal f As frmMain, ByVal button As Func(Of frmADExplorer, Button)) As String
+        Dim active As String = Nothing
+        UI.OnDialog(Of frmADExplorer)(Sub(x)
+                                         active = x.treeAD.ActiveNode?.Text
+                                         button(x).PerformClick()
+                                     End Sub)
+        f.btnBrowse.PerformClick()
+        Return active
+    End Function
+
     <Fact>
     Public Sub A4_LookInBrowseOpensAtTheLocationAndTheChosenObjectBecomesIt()
         Using f As frmMain = Opened()
@@ -206,22 +217,11 @@ Public Class FrmMainTests
             Dim sales As String = CStr(f.ddLookIn.Value)
             Assert.EndsWith("OU=Sales,DC=example,DC=com", sales)
             Assert.Equal({"Frank Fox", "Gina Gray", "Hank Hill", "Iris Ives"}, Names(Search(f, Users)))
-            Dim active As String = Nothing
-            UI.OnDialog(Of frmADExplorer)(Sub(x)
-                                             active = x.treeAD.ActiveNode?.Text
-                                             x.btnCancel.PerformClick()
-                                         End Sub)
-            f.btnBrowse.PerformClick()
-            Assert.Equal("Sales", active)
+            Assert.Equal("Sales", ActiveWhenBrowsing(f, Function(x) x.btnCancel))
             Assert.Equal(sales, f.ddLookIn.Value)
             ' A location chosen before and gone from Sales since opens the tree at Sales, and OK takes it.
             f.ddLookIn.SelectedItem = f.ddLookIn.Items.Add(sales.Replace("OU=Sales", "OU=Gone,OU=Sales"), "Gone")
-            UI.OnDialog(Of frmADExplorer)(Sub(x)
-                                             active = x.treeAD.ActiveNode?.Text
-                                             x.btnOK.PerformClick()
-                                         End Sub)
-            f.btnBrowse.PerformClick()
-            Assert.Equal("Sales", active)
+            Assert.Equal("Sales", ActiveWhenBrowsing(f, Function(x) x.btnOK))
             Assert.Equal(sales, f.ddLookIn.Value)
         End Using
     End Sub
